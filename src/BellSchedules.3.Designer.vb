@@ -1,0 +1,4 @@
+Partial Class BellSchedules
+    Inherits System.Windows.Forms.Form
+
+End Class

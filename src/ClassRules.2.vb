@@ -1,0 +1,79 @@
+Imports GartaZo.export
+
+Partial Public Class ClassRules
+    Inherits System.Windows.Forms.Form
+
+    Public CR As String = "Classrules"
+    ''' <summary>
+    ''' Each row holds a title, a key string, a number starting at 0, and a description. Rows 18 to
+    ''' 22 repeat the five CustomRules defaults in the same order, including the empty fifth one.
+    ''' Keep both in step when reordering or adding rows.
+    ''' </summary>
+    Public rules As Object(,) = New Object(,) {
+        {"Emergency Only", "ExitRed", 0, "Leaving and returning can disrupt learning and should be minimized. Be sure to make good use of time between classes or wait for a break"},
+        {"Responsible Exit", "ExitYellow", 0, "Minimizes classroom disruptions with no more than one student out at a time. Be sure to log out and back in without disrupting the learning"},
+        {"Exit OK", "ExitGreen", 0, "This is the best time to leave with permission. Be sure to log out and back in."},
+        {"No Cell Phones", "CellRed", 0, "Cell phones are not allowed at this time.  Please silence and leave in your backpack. Check/send/receive messages between classes or during break."},
+        {"Educational Cell Use", "CellYellow", 0, "Cell phones are allowed at this time for educational purposes only."},
+        {"Cell Phones Ok", "CellGreen", 0, "Cell phones are allowed at this time, but must be used responsibly.  Do not play music, videos, games, etc.  Don't take video or pictures without permission.  Class with excessive violations will lose privileges"},
+        {"No Food/Drink", "FoodRed", 0, "Do not eat or drink in class at this time.  Snacking can be disruptive and messy. Please snack between classes, before/after school, or durning lunch time. Exceptions: cough drops and bottled water (has a lid)."},
+        {"Responsible Food/Drink", "FoodYellow", 0, "Responsible food/drink means that it cannot disrupt learning. Wrappers should not noisy, It should not cause trips get water, wash hands, throw away garbage outside of break time and clean-up time."},
+        {"Food/Drink OK", "FoodGreen", 0, "Food/drink is allowed at this time. Please clean up after yourselves."},
+        {"No Talking", "talkingRed", 0, "Talking is not allowed at this time.  We are currently working silently and individually or taking a test.  Please be respectful of other learners"},
+        {"One at a Time", "talking1", 0, "Talking is now limited to one person at a time.  We are having one class-wide conversation.  Speakers will be selected randomly or manually by raised hands."},
+        {"Group Work", "talkingG", 0, "Talking is now limited to selected work groups of two or more. This is not time to socialize."},
+        {"Talking OK", "talkingGreen", 0, "Talking is allowed at this time.  Some socializing is a normal and expected part of the school experience."},
+        {"Clean Up", "BackPack", 0, "Make sure to leave your work space/desk clean."},
+        {"Prepared for Class", "Prepared", 0, "Come to class prepared to learn.  Bring with you any expected items such as pencil/pen, paper, notebook, textbook, etc.  Also be at your assigned station/desk on time."},
+        {"On Task", "Task", 0, "Be on task when expected.  Make the most out of every minute designated for learning. If a teacher has to stand near you or redirect you, you may lose a point"},
+        {"Other", "other", 0, "All other disruptions may result in a loss of a point including all other school rules."},
+        {"Gold Stars", "goldstar", 0, "Gold Stars are awarded to students for outstanding achievements and contributions to the class including tutoring others, insightful questions, running flash cards or practice, etc."},
+        {"Respect for others", "other", 0, "Be polite, courteous, and kind."},
+        {"Respect for property", "other", 0, "Take care of school/personal property and assist others accordingly"},
+        {"Respect for learning", "other", 0, "Follow class norms as directed by the teacher--take turns, raise hands, learn and help learn"},
+        {"Be Safe", "other", 0, "Follow all class safety procedures and avoid/report possible dangers"},
+        {"", "other", 0, ""},
+        {"Tardy", "TardyBell", 0, "Be punctual.  Arriving late to class can be disruptive and may require repeated instruction"}}
+
+    ''' <summary>
+    ''' The first eight entries are consequence texts and the rest are numbers. Numbers in a String
+    ''' array only compile with Option Strict Off, and they are stored as text, so 10 becomes "10".
+    ''' </summary>
+    Public Consequences As String() = New String() {"Teacher calls home", "Conference with teacher after class", "New seat assignment", "Additional Assignment", "Extended cell phone ban", "Extended Food/drink ban", "Time out in solution center", "You get one more chance.", 10, 3, 2, 2, 2, 3, 1, 1, "", 1, 0, 0, 0}
+
+
+    ''' <summary>
+    ''' There are five entries, one per TxtCustom0–4 box. The empty last entry leaves the fifth slot
+    ''' blank.
+    ''' </summary>
+    Public CustomRules As String() = New String() {"Respect for others", "Respect for property", "Respect for learning", "Be Safe", ""}
+    Dim RulesLoaded As String = "no"
+
+    Private Sub ClassRules_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' This must run before the centring, which reads Me.Width and Me.Height.
+        RelativeSizing()
+        'format above main:
+        Location = New Point(main.Location.X + (main.Width - Me.Width) / 2, main.Location.Y + (main.Height - Me.Height) / 2)
+
+        FillBoxesRules(0)
+        FillBoxesConsequences()
+
+
+    End Sub
+    Dim Rule As Integer = 0
+
+    Public Sub New()
+
+
+        ' This call is required by the designer.
+        InitializeComponent()
+        ' This has to come after InitializeComponent, because the text boxes don't exist before it
+        ' runs. Index n maps to TxtCustom{n}, whatever order the fields are declared in.
+        TxtCustomRules = New TextBox() {TxtCustom0, TxtCustom1, TxtCustom2, TxtCustom3, TxtCustom4}
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+
+End Class

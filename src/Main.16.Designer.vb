@@ -1,0 +1,53 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TmiLayout4G As ToolStripMenuItem
+    Friend WithEvents TmiLayout4H As ToolStripMenuItem
+    Friend WithEvents TmiLayout5G As ToolStripMenuItem
+    Friend WithEvents TmiLayout5H As ToolStripMenuItem
+    Friend WithEvents TmiLayout6G As ToolStripMenuItem
+    Friend WithEvents TmiLayout6H As ToolStripMenuItem
+    Friend WithEvents TmiLayout7G As ToolStripMenuItem
+    Friend WithEvents TmiLayout7H As ToolStripMenuItem
+    Friend WithEvents TmiSaveLayoutG As ToolStripMenuItem
+    Friend WithEvents TmiSaveLayoutH As ToolStripMenuItem
+    Friend WithEvents PicCleanUp As PictureBox
+    Friend WithEvents tmiActivity7 As ToolStripMenuItem
+    Friend WithEvents tmiActivity8 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As ToolStripSeparator
+    Friend WithEvents TmiFoodDrink As ToolStripMenuItem
+    Friend WithEvents TmiTalking As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As ToolStripSeparator
+    Friend WithEvents TmiCleanUp As ToolStripMenuItem
+    Friend WithEvents TmiPrepared As ToolStripMenuItem
+    Friend WithEvents TmiOther As ToolStripMenuItem
+    Friend WithEvents TmiGoldStar As ToolStripMenuItem
+    Friend WithEvents TmiClassNorms As ToolStripMenuItem
+    Friend WithEvents TmiRules As ToolStripMenuItem
+    Friend WithEvents TmiViewPoints As ToolStripMenuItem
+    Friend WithEvents TmiClassAverages As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
+    Friend WithEvents LblActTimer As Label
+    Friend WithEvents LblBegBell As Label
+    Friend WithEvents CmsExit As ContextMenuStrip
+    Friend WithEvents tmiSignInOut As ToolStripMenuItem
+    Friend WithEvents PicMove As PictureBox
+    Friend WithEvents CmsEdit As ContextMenuStrip
+    Friend WithEvents TmiEnableEdit As ToolStripMenuItem
+    Friend WithEvents TmiSaveEdit As ToolStripMenuItem
+    Friend WithEvents TmrExit As Timer
+    Friend WithEvents TmiEmergencies As ToolStripMenuItem
+    Friend WithEvents TmiTest As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As ToolStripSeparator
+    Friend WithEvents PicEditF2 As PictureBox
+    Friend WithEvents PicEditF1 As PictureBox
+    Friend WithEvents PicEditW1 As PictureBox
+    Friend WithEvents PicEditW2 As PictureBox
+    Friend WithEvents PicEditW3 As PictureBox
+    Friend WithEvents PicEditW4 As PictureBox
+    Friend WithEvents PicEditW5 As PictureBox
+    Friend WithEvents PicEditA1 As PictureBox
+    Friend WithEvents PicEditA2 As PictureBox
+End Class

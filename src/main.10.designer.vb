@@ -1,0 +1,49 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblPart20 As Label
+    Friend WithEvents lblPart21 As Label
+    Friend WithEvents lblPart22 As Label
+    Friend WithEvents lblPart23 As Label
+    Friend WithEvents lblPart24 As Label
+    Friend WithEvents lblPart25 As Label
+    Friend WithEvents lblPart26 As Label
+    Friend WithEvents lblPart27 As Label
+    Friend WithEvents lblPart28 As Label
+    Friend WithEvents lblPart29 As Label
+    Friend WithEvents lblPart30 As Label
+    Friend WithEvents lblPart31 As Label
+    Friend WithEvents lblPart32 As Label
+    Friend WithEvents lblPart33 As Label
+    Friend WithEvents lblPart34 As Label
+    Friend WithEvents lblPart35 As Label
+    Friend WithEvents lblPart36 As Label
+    Friend WithEvents lblPart37 As Label
+    Friend WithEvents lblPart38 As Label
+    Friend WithEvents lblPart39 As Label
+    Friend WithEvents lblSelected00 As Label
+    Friend WithEvents lblSelected01 As Label
+    Friend WithEvents lblSelected02 As Label
+    Friend WithEvents lblSelected03 As Label
+    Friend WithEvents lblSelected04 As Label
+    Friend WithEvents lblSelected05 As Label
+    Friend WithEvents lblSelected06 As Label
+    Friend WithEvents lblSelected07 As Label
+    Friend WithEvents lblSelected09 As Label
+    Friend WithEvents lblSelected10 As Label
+    Friend WithEvents lblSelected11 As Label
+    Friend WithEvents lblSelected14 As Label
+    Friend WithEvents lblSelected12 As Label
+    Friend WithEvents lblSelected15 As Label
+    Friend WithEvents lblSelected13 As Label
+    Friend WithEvents lblSelected16 As Label
+    Friend WithEvents lblSelected17 As Label
+    Friend WithEvents lblSelected18 As Label
+    Friend WithEvents lblSelected19 As Label
+    Friend WithEvents lblSelected20 As Label
+    Friend WithEvents lblSelected21 As Label
+    Friend WithEvents lblSelected24 As Label
+    Friend WithEvents lblSelected22 As Label
+    Friend WithEvents lblSelected25 As Label
+    Friend WithEvents lblSelected23 As Label
+End Class

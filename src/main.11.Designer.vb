@@ -1,0 +1,56 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblSelected26 As Label
+    Friend WithEvents lblSelected27 As Label
+    Friend WithEvents lblSelected28 As Label
+    Friend WithEvents lblSelected29 As Label
+    Friend WithEvents lblSelected30 As Label
+    Friend WithEvents lblSelected31 As Label
+    Friend WithEvents lblSelected34 As Label
+    Friend WithEvents lblSelected32 As Label
+    Friend WithEvents lblSelected35 As Label
+    Friend WithEvents lblSelected33 As Label
+    Friend WithEvents lblSelected36 As Label
+    Friend WithEvents lblSelected37 As Label
+    Friend WithEvents lblSelected38 As Label
+    Friend WithEvents lblSelected39 As Label
+    Friend WithEvents tmiRandomLayout As ToolStripMenuItem
+    Friend WithEvents cmsSeat As ContextMenuStrip
+    Friend WithEvents tmiSelectParticipant As ToolStripMenuItem
+    Friend WithEvents tmiChangePicture As ToolStripMenuItem
+    Friend WithEvents tmiAssigned As ToolStripMenuItem
+    Friend WithEvents tmiDoNotSitBy As ToolStripMenuItem
+    Friend WithEvents ofdChangePicture As OpenFileDialog
+    Friend WithEvents tmiAbsent As ToolStripMenuItem
+    Friend WithEvents tmrFlash As Timer
+    Friend WithEvents ofdSelectCards As OpenFileDialog
+    Friend WithEvents tmiAutomated As ToolStripMenuItem
+    Friend WithEvents tmiManual As ToolStripMenuItem
+    Friend WithEvents tmiAutoRandom As ToolStripMenuItem
+    Friend WithEvents tmiManualRandom As ToolStripMenuItem
+    Friend WithEvents CmsFlashTimer As ContextMenuStrip
+    Friend WithEvents tmiSlower As ToolStripMenuItem
+    Friend WithEvents tmiFaster As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As ToolStripMenuItem
+    Friend WithEvents tmiCreateClass As ToolStripMenuItem
+    Friend WithEvents fbdSetFolder2 As FolderBrowserDialog
+    Friend WithEvents lblName00 As Label
+    Friend WithEvents lblPart01 As Label
+    Friend WithEvents ofdSelectWarmups As OpenFileDialog
+    Friend WithEvents txtW6 As TextBox
+    Friend WithEvents txtA6 As TextBox
+    Friend WithEvents btnS6 As Button
+    Friend WithEvents btnA6 As Button
+    Friend WithEvents tmrMarquee As Timer
+    Friend WithEvents csmMarquee As ContextMenuStrip
+    Friend WithEvents tsmMarqueeEdit As ToolStripMenuItem
+    Friend WithEvents tsmMarqueeSave As ToolStripMenuItem
+    Friend WithEvents tmiView As ToolStripMenuItem
+    Friend WithEvents tmrTimer As Timer
+    Friend WithEvents cmsChronometer As ContextMenuStrip
+    Friend WithEvents tmiReset As ToolStripMenuItem
+    Friend WithEvents tmiFlashSequential As ToolStripMenuItem
+    Friend WithEvents tmiShowLessonPlan As ToolStripMenuItem
+    Friend WithEvents tmiNormal As ToolStripMenuItem
+End Class

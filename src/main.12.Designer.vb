@@ -1,0 +1,49 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tmiScheduleH As ToolStripMenuItem
+    Friend WithEvents tmiEnterBdays As ToolStripMenuItem
+    Friend WithEvents tmiRenameLayouts As ToolStripMenuItem
+    Friend WithEvents btnNextWU As Button
+    Friend WithEvents btnPrevWU As Button
+    Friend WithEvents cmsStudentSelector As ContextMenuStrip
+    Friend WithEvents tmiRandomLess1 As ToolStripMenuItem
+    Friend WithEvents tmiSkip As ToolStripMenuItem
+    Friend WithEvents cmsBirthdays As ContextMenuStrip
+    Friend WithEvents tmiRemove As ToolStripMenuItem
+    Friend WithEvents tmiLearn As ToolStripMenuItem
+    Friend WithEvents tmiCountUp As ToolStripMenuItem
+    Friend WithEvents LblTimer As Label
+    Friend WithEvents tmiIntervals As ToolStripMenuItem
+    Friend WithEvents tmiResetTimer As ToolStripMenuItem
+    Friend WithEvents btnRevWu As Button
+    Friend WithEvents PicTimer As PictureBox
+    Friend WithEvents picCollapse As PictureBox
+    Friend WithEvents txtStudent As TextBox
+    Friend WithEvents picNameTop As PictureBox
+    Friend WithEvents tmiProfile As ToolStripMenuItem
+    Friend WithEvents tmiChallenge As ToolStripMenuItem
+    Friend WithEvents tmiAdjustments As ToolStripMenuItem
+    Friend WithEvents txtW1 As RichTextBox
+    Friend WithEvents txtA1 As RichTextBox
+    Friend WithEvents txtW2 As RichTextBox
+    Friend WithEvents txtW3 As RichTextBox
+    Friend WithEvents txtW4 As RichTextBox
+    Friend WithEvents txtW5 As RichTextBox
+    Friend WithEvents txtA2 As RichTextBox
+    Friend WithEvents txtA3 As RichTextBox
+    Friend WithEvents txtA4 As RichTextBox
+    Friend WithEvents txtA5 As RichTextBox
+    Friend WithEvents lbCalendar As ListBox
+    Friend WithEvents tmrDates As Timer
+    Friend WithEvents picTL As PictureBox
+    Friend WithEvents picTR As PictureBox
+    Friend WithEvents picBL As PictureBox
+    Friend WithEvents picBR As PictureBox
+    Friend WithEvents btnLeftPoints As Button
+    Friend WithEvents btnRightPoints As Button
+    Friend WithEvents TmiCompetition As ToolStripMenuItem
+    Friend WithEvents tmiHideSeat As ToolStripMenuItem
+    Friend WithEvents nudChallenge As NumericUpDown
+    Friend WithEvents picWuStud1 As PictureBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents picWuStud2 As PictureBox
+    Friend WithEvents picWuStud3 As PictureBox
+    Friend WithEvents picWuStud4 As PictureBox
+    Friend WithEvents picWuStud5 As PictureBox
+    Friend WithEvents picWuStud1x As PictureBox
+    Friend WithEvents picWuStud2x As PictureBox
+    Friend WithEvents picWuStud3x As PictureBox
+    Friend WithEvents picWuStud4x As PictureBox
+    Friend WithEvents picWuStud5x As PictureBox
+    Friend WithEvents RtfFlash2 As RichTextBox
+    Friend WithEvents RtfFlash1 As RichTextBox
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents tmiFullSize As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents TmiActivity1 As ToolStripMenuItem
+    Friend WithEvents tmiActivity2 As ToolStripMenuItem
+    Friend WithEvents tmiActivity3 As ToolStripMenuItem
+    Friend WithEvents tmiActivity4 As ToolStripMenuItem
+    Friend WithEvents tmiActivity5 As ToolStripMenuItem
+    Friend WithEvents tmiActivity6 As ToolStripMenuItem
+    Friend WithEvents tmiWhiteBoard As ToolStripMenuItem
+    Friend WithEvents rtbExport As RichTextBox
+    Friend WithEvents tmiExportAll As ToolStripMenuItem
+    Friend WithEvents tmiOpenRTF As ToolStripMenuItem
+    Friend WithEvents ofdRTF As OpenFileDialog
+    Friend WithEvents rtbTextArea As RichTextBox
+    Friend WithEvents btnVolume As Button
+    Friend WithEvents tmiPractice As ToolStripMenuItem
+    Friend WithEvents tmiPracticeReverse As ToolStripMenuItem
+    Friend WithEvents tmiPracticeSequential As ToolStripMenuItem
+    Friend WithEvents tmiPracticeRandom As ToolStripMenuItem
+    Friend WithEvents tmiPreviousPractice As ToolStripMenuItem
+    Friend WithEvents tmiAllQuestions As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents rtbBehindTools As RichTextBox
+    Friend WithEvents rtbWhiteBoard As RichTextBox
+    Friend WithEvents TmiHelp As ToolStripMenuItem
+    Friend WithEvents TmiAbout As ToolStripMenuItem
+    Friend WithEvents TmiYouTube As ToolStripMenuItem
+    Friend WithEvents TmiShowSequenceNumbers As ToolStripMenuItem
+    Friend WithEvents RtbTemp As RichTextBox
+    Friend WithEvents TmiCmsAbsent As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents TmrBreak As Timer
+    Friend WithEvents tmiCellPhone As ToolStripMenuItem
+    Friend WithEvents TmiBreakTimeNow As ToolStripMenuItem
+    Friend WithEvents TmiEndBreak As ToolStripMenuItem
+    Friend WithEvents TmrMoveSeats As Timer
+End Class

@@ -1,0 +1,50 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TmiLayout4F As ToolStripMenuItem
+    Friend WithEvents TmiLayout5A As ToolStripMenuItem
+    Friend WithEvents TmiLayout5B As ToolStripMenuItem
+    Friend WithEvents TmiLayout5C As ToolStripMenuItem
+    Friend WithEvents TmiLayout5D As ToolStripMenuItem
+    Friend WithEvents TmiLayout5E As ToolStripMenuItem
+    Friend WithEvents TmiLayout5F As ToolStripMenuItem
+    Friend WithEvents TmiLayout6A As ToolStripMenuItem
+    Friend WithEvents TmiLayout6B As ToolStripMenuItem
+    Friend WithEvents TmiLayout6C As ToolStripMenuItem
+    Friend WithEvents TmiLayout6D As ToolStripMenuItem
+    Friend WithEvents TmiLayout6E As ToolStripMenuItem
+    Friend WithEvents TmiLayout6F As ToolStripMenuItem
+    Friend WithEvents TmiLayout7A As ToolStripMenuItem
+    Friend WithEvents TmiLayout7B As ToolStripMenuItem
+    Friend WithEvents TmiLayout7C As ToolStripMenuItem
+    Friend WithEvents TmiLayout7D As ToolStripMenuItem
+    Friend WithEvents TmiLayout7E As ToolStripMenuItem
+    Friend WithEvents TmiLayout7F As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents PicPrepared As PictureBox
+    Friend WithEvents PicFood As PictureBox
+    Friend WithEvents PicExit As PictureBox
+    Friend WithEvents PicTask As PictureBox
+    Friend WithEvents PicTalk As PictureBox
+    Friend WithEvents PicGoldStar As PictureBox
+    Friend WithEvents PicOther As PictureBox
+    Friend WithEvents PicActivity As PictureBox
+    Friend WithEvents LbActivities As ListBox
+    Friend WithEvents LbTargets As ListBox
+    Friend WithEvents TmrTargets As Timer
+    Friend WithEvents PicHidden As PictureBox
+    Friend WithEvents CmsDeduct As ContextMenuStrip
+    Friend WithEvents TmrActivities As Timer
+    Friend WithEvents tmiLoadG As ToolStripMenuItem
+    Friend WithEvents tmiLoadH As ToolStripMenuItem
+    Friend WithEvents TmiLayout0G As ToolStripMenuItem
+    Friend WithEvents TmiLayout0H As ToolStripMenuItem
+    Friend WithEvents TmiLayout1G As ToolStripMenuItem
+    Friend WithEvents TmiLayout1H As ToolStripMenuItem
+    Friend WithEvents TmiLayout2G As ToolStripMenuItem
+    Friend WithEvents TmiLayout2H As ToolStripMenuItem
+    Friend WithEvents TmiLayout3G As ToolStripMenuItem
+    Friend WithEvents TmiLayout3H As ToolStripMenuItem
+End Class

@@ -1,0 +1,52 @@
+Partial Class main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PicEditA3 As PictureBox
+    Friend WithEvents PicEditA4 As PictureBox
+    Friend WithEvents PicEditA5 As PictureBox
+    Friend WithEvents TmrResetVolume As Timer
+    Friend WithEvents RtbT1 As RichTextBox
+    Friend WithEvents PicFont As PictureBox
+    Friend WithEvents CmsLblTimer As ContextMenuStrip
+    Friend WithEvents Tmi30Sec As ToolStripMenuItem
+    Friend WithEvents Tmi1Min As ToolStripMenuItem
+    Friend WithEvents Tmi2Min As ToolStripMenuItem
+    Friend WithEvents Tmi3Min As ToolStripMenuItem
+    Friend WithEvents Tmi4Min As ToolStripMenuItem
+    Friend WithEvents Tmi5Min As ToolStripMenuItem
+    Friend WithEvents Tmi6Min As ToolStripMenuItem
+    Friend WithEvents Tmi7Min As ToolStripMenuItem
+    Friend WithEvents Tmi8Min As ToolStripMenuItem
+    Friend WithEvents Tmi9Min As ToolStripMenuItem
+    Friend WithEvents Tmi10Min As ToolStripMenuItem
+    Friend WithEvents TmiSetTimer As ToolStripMenuItem
+    Friend WithEvents PicFontPractice As PictureBox
+    Friend WithEvents TmrCopyWait As Timer
+    Friend WithEvents PicSplash As PictureBox
+    Friend WithEvents TmrFlasher As Timer
+    Friend WithEvents TmiStudentOrder As ToolStripMenuItem
+    Friend WithEvents TmrPrep As Timer
+    Friend WithEvents TmiRestore As ToolStripMenuItem
+    Friend WithEvents PicEditInstructions As PictureBox
+    Friend WithEvents CmsCopyPaste As ContextMenuStrip
+    Friend WithEvents CopyToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TmiAttendanceToday As ToolStripMenuItem
+    Public WithEvents seat08 As PictureBox
+    Friend WithEvents lblName08 As Label
+    Friend WithEvents lblSelected08 As Label
+    Friend WithEvents lblPart08 As Label
+    Friend WithEvents TmiTbFontSize As ToolStripMenuItem
+    Friend WithEvents TmiClearStudents As ToolStripMenuItem
+    Friend WithEvents TmiExit As ToolStripMenuItem
+    Friend WithEvents TmiShow2 As ToolStripMenuItem
+    Friend WithEvents TmiShow3 As ToolStripMenuItem
+    Friend WithEvents TmiShow4 As ToolStripMenuItem
+    Friend WithEvents TmiShow5 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator17 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator16 As ToolStripSeparator
+    Friend WithEvents tmiShowPractice2 As ToolStripMenuItem
+    Friend WithEvents TmiMultipleChoice2 As ToolStripMenuItem
+    Friend WithEvents TmiFlash1Line As ToolStripMenuItem
+End Class
