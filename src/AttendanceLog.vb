@@ -46,6 +46,8 @@ Public Class AttendanceLog
             dtg = mydate
 
             DgvAttendanceLog.Rows.Add(New Object() {main.DtAttendanceLogs(main.SelectedClass).Rows(i)(0), (dtg), main.DtAttendanceLogs(main.SelectedClass).Rows(i)(2)})
+            ' The grid row keeps its table row, which Save writes back to whatever the sort.
+            DgvAttendanceLog.Rows(DgvAttendanceLog.Rows.Count - 1).Tag = i
 
         Next
 
@@ -96,9 +98,7 @@ Public Class AttendanceLog
                 ' Moving the current cell ends any edit in progress, so a value still being typed
                 ' is committed before it is read.
                 DgvAttendanceLog.CurrentCell = DgvAttendanceLog(c, i)
-                ' Rows are copied by position, so grid row i overwrites table row i whatever order
-                ' the grid is sorted in.
-                main.DtAttendanceLogs(main.SelectedClass).Rows(i)(c) = DgvAttendanceLog.Rows(i).Cells(c).Value
+                main.DtAttendanceLogs(main.SelectedClass).Rows(DgvAttendanceLog.Rows(i).Tag)(c) = DgvAttendanceLog.Rows(i).Cells(c).Value
             Next
         Next
 

@@ -176,7 +176,7 @@ Partial Public Class BellSchedules
         End If
         txtAdjust.Text = main.DtClassesStr.Rows(main.SelectedClass)(13)
     End Sub
-    Private Sub BtnOK_Click(sender As Object, e As EventArgs)
+    Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
         OK()
     End Sub
     ''' <summary>
@@ -423,7 +423,7 @@ Partial Public Class BellSchedules
             main.DtClassesStr.Rows(U)(13) = txtAdjust.Text
         Next
     End Sub
-    Private Sub BtnCancel_Click(sender As Object, e As EventArgs)
+    Private Sub BtnCancel_Click(sender As Object, e As EventArgs) Handles BtnCancel.Click
         main.BSOpen = 0
         Me.Close()
     End Sub

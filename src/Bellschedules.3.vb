@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 Partial Public Class BellSchedules
     Inherits System.Windows.Forms.Form
 
-    Private Sub CbSchedules_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub CbSchedules_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbSchedules.SelectedIndexChanged
         ' Under Option Compare Text, "Yes" also matches; any other value ignores the change.
         If loaded = "yes" Then
             ValidateTimes()

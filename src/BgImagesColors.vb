@@ -9,6 +9,7 @@ Imports System.Reflection
 ''' </summary>
 Public Class BgImagesColors
     Private Sub BgImagesColors_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        RelativeSizing()
 
         ' Centres the dialog over main. The division is floating point and is rounded on
         ' conversion, e.g. X 100, main width 800, dialog width 371 gives 314.5, which rounds to
@@ -22,6 +23,8 @@ Public Class BgImagesColors
 
 
         TxtCurrent.Text = main.DtClassesStr.Rows(main.SelectedClass).Item(31)
+        ' the mode saved by OK: 1 colour, 0 image
+        CbColor.Checked = (main.DtClassesInt.Rows(main.SelectedClass).Item(86) = 1)
         BindWebColors()
         CmbWebColor.Text = ""
 

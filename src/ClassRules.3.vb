@@ -11,11 +11,11 @@ Partial Public Class ClassRules
         ' setting of 20 gives doubleSize 14, the three 0.5 sizes 10 and pad 4. A setting of 25
         ' gives 12, not 13, for the 0.5 sizes. Settings of 1 or less give a font size of 0, which
         ' the Font constructor rejects.
-        Dim doubleSize As Integer = DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.7
-        Dim fullSize As Integer = DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.5
-        Dim halfSize As Integer = DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.5
-        Dim smallSize As Integer = DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.5
-        Dim pad As Integer = DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.2
+        Dim doubleSize As Integer = main.DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.7
+        Dim fullSize As Integer = main.DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.5
+        Dim halfSize As Integer = main.DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.5
+        Dim smallSize As Integer = main.DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.5
+        Dim pad As Integer = main.DtClassesInt.Rows(main.SelectedClass).Item(12) * 0.2
         LblTitle.Location = New Point(pad, pad)                                                 'These are loose assumptions based on DT_CLASSES Column 12
         LblTitle.Font = New Font("Microsoft Sans Serif", doubleSize, FontStyle.Bold)
         ' The title's height is read after its font is set, so the font must be assigned first.

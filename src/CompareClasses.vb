@@ -61,7 +61,7 @@ Public Class CompareClasses
         For j As Integer = 0 To main.DtClassAverages.Columns.Count - 1
             DgvCompare.Rows.Add(New String() {RowHeaders(j), main.DtClassAverages.Rows(0)(j), main.DtClassAverages.Rows(1)(j), main.DtClassAverages.Rows(2)(j), main.DtClassAverages.Rows(3)(j), main.DtClassAverages.Rows(4)(j), main.DtClassAverages.Rows(5)(j), main.DtClassAverages.Rows(6)(j), main.DtClassAverages.Rows(7)(j)})
         Next
-        For i As Integer = 1 To 7
+        For i As Integer = 1 To 8
             ' ConvertSeconds leaves its result in StudentProfile.Converted, so it is read right
             ' after each call, before the next call overwrites it. Rows 5 and 7 hold tardy and
             ' exit seconds.
@@ -121,7 +121,7 @@ Public Class CompareClasses
     End Sub
 
     ''' <summary>
-    ''' Sums each class's DtPoints table over sessions 1 to NumSessions. Session count and student
+    ''' Sums each class's DtPoints table over seats 0 to NumSessions - 1. Session count and student
     ''' count come from the selected class and are applied to all eight classes.
     ''' </summary>
     Public Sub CalculateClassTotals()
@@ -129,16 +129,15 @@ Public Class CompareClasses
         Dim NumSessions As Integer = main.DtClassesInt.Rows(main.SelectedClass)(27)
         Dim NumStudents As Integer = main.DtClassesInt.Rows(main.SelectedClass)(11)
         For k As Integer = 0 To 7
-            ' Row 0 is skipped, so each DtPoints table needs at least NumSessions + 1 rows. With
-            ' NumSessions at 0 every sum is 0.
-            For i As Integer = 1 To NumSessions
+            ' Rows 0 to NumSessions - 1 are the seats in use. With NumSessions at 0 every sum is 0.
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(4)
             Next
             ' DtClassAverages is shared by totals and averages, so the grid shows whichever ran
             ' last.
             main.DtClassAverages.Rows(k)(0) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(0)
             Next
             main.DtClassAverages.Rows(k)(1) = temp
@@ -151,87 +150,87 @@ Public Class CompareClasses
                 main.DtClassAverages.Rows(k)(2) = 0
             End If
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(22)
             Next
             main.DtClassAverages.Rows(k)(3) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(33)
             Next
             main.DtClassAverages.Rows(k)(4) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(34)
             Next
             main.DtClassAverages.Rows(k)(5) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(8)
             Next
             main.DtClassAverages.Rows(k)(6) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(23)
             Next
             main.DtClassAverages.Rows(k)(7) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(11)
             Next
             main.DtClassAverages.Rows(k)(8) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(14)
             Next
             main.DtClassAverages.Rows(k)(9) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(19)
             Next
             main.DtClassAverages.Rows(k)(10) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(17)
             Next
             main.DtClassAverages.Rows(k)(11) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(24)
             Next
             main.DtClassAverages.Rows(k)(12) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(20)
             Next
             main.DtClassAverages.Rows(k)(13) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(28)
             Next
             main.DtClassAverages.Rows(k)(14) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(29)
             Next
             main.DtClassAverages.Rows(k)(15) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(30)
             Next
             main.DtClassAverages.Rows(k)(16) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(31)
             Next
             main.DtClassAverages.Rows(k)(17) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(32)
             Next
             main.DtClassAverages.Rows(k)(18) = temp
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(21)
             Next
             main.DtClassAverages.Rows(k)(19) = temp
@@ -250,12 +249,12 @@ Public Class CompareClasses
         Dim NumSessions As Integer = main.DtClassesInt.Rows(main.SelectedClass)(27)
         Dim NumStudents As Integer = main.DtClassesInt.Rows(main.SelectedClass)(11)
         For k As Integer = 0 To 7
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(4)
             Next
             main.DtClassAverages.Rows(k)(0) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(0)
             Next
             main.DtClassAverages.Rows(k)(1) = Math.Round(temp / NumStudents, 1)
@@ -268,87 +267,87 @@ Public Class CompareClasses
                 main.DtClassAverages.Rows(k)(2) = 0
             End If
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(22)
             Next
             main.DtClassAverages.Rows(k)(3) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(33)
             Next
             main.DtClassAverages.Rows(k)(4) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(34)
             Next
             main.DtClassAverages.Rows(k)(5) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(8)
             Next
             main.DtClassAverages.Rows(k)(6) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(23)
             Next
             main.DtClassAverages.Rows(k)(7) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(11)
             Next
             main.DtClassAverages.Rows(k)(8) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(14)
             Next
             main.DtClassAverages.Rows(k)(9) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(19)
             Next
             main.DtClassAverages.Rows(k)(10) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
-                temp += main.DtPoints(k).Rows(i)(24)
+            For i As Integer = 0 To NumSessions - 1
+                temp += main.DtPoints(k).Rows(i)(17)
             Next
             main.DtClassAverages.Rows(k)(11) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
-                temp += main.DtPoints(k).Rows(i)(17)
+            For i As Integer = 0 To NumSessions - 1
+                temp += main.DtPoints(k).Rows(i)(24)
             Next
             main.DtClassAverages.Rows(k)(12) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(20)
             Next
             main.DtClassAverages.Rows(k)(13) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(28)
             Next
             main.DtClassAverages.Rows(k)(14) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(29)
             Next
             main.DtClassAverages.Rows(k)(15) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(30)
             Next
             main.DtClassAverages.Rows(k)(16) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(31)
             Next
             main.DtClassAverages.Rows(k)(17) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(32)
             Next
             main.DtClassAverages.Rows(k)(18) = Math.Round(temp / NumStudents, 1)
             temp = 0
-            For i As Integer = 1 To NumSessions
+            For i As Integer = 0 To NumSessions - 1
                 temp += main.DtPoints(k).Rows(i)(21)
             Next
             main.DtClassAverages.Rows(k)(19) = Math.Round(temp / NumStudents, 1)

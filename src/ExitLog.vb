@@ -42,6 +42,8 @@ Public Class ExitLog
         ' the top.
         For i As Integer = main.DtExitLogs(main.SelectedClass).Rows.Count - 1 To 0 Step -1
             DgvExitLog.Rows.Add(main.DtExitLogs(main.SelectedClass).Rows(i).Item(0), main.DtExitLogs(main.SelectedClass).Rows(i).Item(1), main.DtExitLogs(main.SelectedClass).Rows(i).Item(2), main.DtExitLogs(main.SelectedClass).Rows(i).Item(3), main.DtExitLogs(main.SelectedClass).Rows(i).Item(4), main.DtExitLogs(main.SelectedClass).Rows(i).Item(5), main.DtExitLogs(main.SelectedClass).Rows(i).Item(6))
+            ' The grid row keeps its table row, which Save writes back to.
+            DgvExitLog.Rows(DgvExitLog.Rows.Count - 1).Tag = i
         Next i
     End Sub
     Private Sub RelativeSizing()
@@ -74,9 +76,7 @@ Public Class ExitLog
                 ' Moving the current cell ends any edit in progress, so the value read next
                 ' includes what the user was still typing.
                 DgvExitLog.CurrentCell = DgvExitLog(c, r)
-                ' Grid row r is written to table row r, so the table must have at least as many
-                ' rows as the grid and at least seven columns.
-                main.DtExitLogs(main.SelectedClass).Rows(r)(c) = DgvExitLog.Rows(r).Cells(c).Value
+                main.DtExitLogs(main.SelectedClass).Rows(DgvExitLog.Rows(r).Tag)(c) = DgvExitLog.Rows(r).Cells(c).Value
             Next c
         Next r
     End Sub

@@ -1,11 +1,11 @@
 Public Class FileExists
     Private Sub BtnYes_Click(sender As Object, e As EventArgs) Handles BtnYes.Click
-        SetBuilder.replace = "yes"
+        QnA.replace = "yes"
         Me.Close()
     End Sub
 
     Private Sub BtnNo_Click(sender As Object, e As EventArgs) Handles BtnNo.Click
-        SetBuilder.replace = "no"
+        QnA.replace = "no"
         Me.Close()
     End Sub
     ''' <summary>

@@ -130,4 +130,231 @@ Partial Public Class LessonPlanning
         End Try
     End Sub
 
+    'fills the unit list with the course's units and the lesson list with the lessons of the unit
+    'in CmbUnit; the texts FillBoxes set stay
+    Private Sub PopulateCMBUnits()
+        Dim unitText As String = CmbUnit.Text
+        lessonLoaded = "no"
+        CmbUnit.Items.Clear()
+        For u As Integer = 0 To main.DtCourses(SelectedCourse).Rows.Count - 1
+            If main.DtCourses(SelectedCourse).Rows(u)(0) = "" Or CmbUnit.Items.Contains(main.DtCourses(SelectedCourse).Rows(u)(0)) Then Continue For
+            CmbUnit.Items.Add(main.DtCourses(SelectedCourse).Rows(u)(0))
+        Next
+        CmbUnit.Text = unitText
+        lessonLoaded = "yes"
+    End Sub
+    Private Sub PopulateCMBLessons()
+        Dim lessonText As String = CmbLesson.Text
+        lessonLoaded = "no"
+        CmbLesson.Items.Clear()
+        For L As Integer = 0 To main.DtCourses(SelectedCourse).Rows.Count - 1
+            If main.DtCourses(SelectedCourse).Rows(L)(0) <> CmbUnit.Text Or main.DtCourses(SelectedCourse).Rows(L)(1) = "" Then Continue For
+            If CmbLesson.Items.Contains(main.DtCourses(SelectedCourse).Rows(L)(1)) Then Continue For
+            CmbLesson.Items.Add(main.DtCourses(SelectedCourse).Rows(L)(1))
+        Next
+        CmbLesson.Text = lessonText
+        lessonLoaded = "yes"
+    End Sub
+
+    'choosing a unit shows its first lesson, choosing a lesson shows that lesson; column 28 follows
+    Private Sub CmbUnit_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbUnit.SelectedIndexChanged
+        If lessonLoaded = "no" Or CmbUnit.SelectedIndex = -1 Then Exit Sub
+        For i As Integer = 0 To main.DtCourses(SelectedCourse).Rows.Count - 1
+            If main.DtCourses(SelectedCourse).Rows(i)(0) = CmbUnit.SelectedItem Then
+                main.DtClassesInt.Rows(main.SelectedClass).Item(28) = i
+                FillBoxes()
+                PopulateCMBLessons()
+                Exit For
+            End If
+        Next
+    End Sub
+    Private Sub CmbLesson_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbLesson.SelectedIndexChanged
+        If lessonLoaded = "no" Or CmbLesson.SelectedIndex = -1 Then Exit Sub
+        For i As Integer = 0 To main.DtCourses(SelectedCourse).Rows.Count - 1
+            If main.DtCourses(SelectedCourse).Rows(i)(0) = CmbUnit.Text And main.DtCourses(SelectedCourse).Rows(i)(1) = CmbLesson.SelectedItem Then
+                main.DtClassesInt.Rows(main.SelectedClass).Item(28) = i
+                FillBoxes()
+                PopulateCMBLessons()
+                Exit For
+            End If
+        Next
+    End Sub
+
+    'a new lesson starts as an empty row in the same unit; LessonChecker removes it if it is never saved
+    Private Sub BtnNew_Click(sender As Object, e As EventArgs) Handles BtnNew.Click
+        Dim unitText As String = CmbUnit.Text
+        Dim lesson As DataRow = main.DtCourses(SelectedCourse).NewRow
+        For i As Integer = 0 To 50
+            If i < 25 Then lesson(i) = "" Else lesson(i) = 0
+        Next
+        main.DtCourses(SelectedCourse).Rows.Add(lesson)
+        main.DtClassesInt.Rows(main.SelectedClass).Item(28) = main.DtCourses(SelectedCourse).Rows.Count - 1
+        NewLesson = "yes"
+        FillBoxes()
+        lessonLoaded = "no"
+        CmbUnit.Text = unitText
+        lessonLoaded = "yes"
+        PopulateCMBLessons()
+    End Sub
+
+    Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
+        SaveLesson()
+    End Sub
+    Private Sub BtnSaveClose_Click(sender As Object, e As EventArgs) Handles BtnSaveClose.Click
+        SaveLesson()
+        If Saving = "yes" Then Me.Close()
+    End Sub
+    Private Sub BtnCancel_Click(sender As Object, e As EventArgs) Handles BtnCancel.Click
+        If NewLesson = "yes" Then LessonChecker()
+        NewLesson = "no"
+        Me.Close()
+    End Sub
+
+    'writes the boxes into the lesson (column layout in FillBoxes), puts it on the main screen and saves
+    Private Sub SaveLesson()
+        Saving = "no"
+        ' a lesson without a name stays an empty row, which LessonChecker removes
+        If CmbLesson.Text = "" Then
+            MsgBox("Name the lesson first")
+            Exit Sub
+        End If
+        Dim lesson As DataRow = main.DtCourses(SelectedCourse).Rows(selectedLesson)
+        lesson(0) = CmbUnit.Text
+        lesson(1) = CmbLesson.Text
+        lesson(2) = RtbTarget.Text
+        lesson(3) = RtbDates.Text
+        For i As Integer = 0 To 7
+            lesson(i + 4) = CbActivities(i).Text
+            lesson(i + 12) = RtbActivities(i).Text
+            lesson(i + 25) = NudActivities(i).Value
+        Next
+        lesson(20) = RtbReflection.Text
+        lesson(21) = RtbFlashFile.Text
+        lesson(22) = RtbFlashInstructions.Text
+        lesson(23) = RtbPracticeFile.Text
+        lesson(24) = RtbPracticeInstructions.Text
+        If CbAutoCell.Checked Then lesson(49) = 1 Else lesson(49) = 0
+        If CbAutoTalk.Checked Then lesson(50) = 1 Else lesson(50) = 0
+        main.DtClassesInt.Rows(main.SelectedClass).Item(28) = selectedLesson
+        main.ApplyLP()
+        main.SaveClass()
+        PopulateCMBUnits()
+        PopulateCMBLessons()
+        PopulateActivities()
+        NewLesson = "no"
+        Saving = "yes"
+    End Sub
+
+    Private Sub BtnDelete_Click(sender As Object, e As EventArgs) Handles BtnDelete.Click
+        If MsgBox("Delete the lesson " & CmbLesson.Text & "?", MsgBoxStyle.YesNo, "") = MsgBoxResult.No Then Exit Sub
+        main.DtCourses(SelectedCourse).Rows.RemoveAt(selectedLesson)
+        ' FillBoxes shows a row, so a course keeps one lesson
+        If main.DtCourses(SelectedCourse).Rows.Count = 0 Then main.DtCourses(SelectedCourse).Rows.Add(main.StartingDtCourses)
+        selectedLesson = main.DtCourses(SelectedCourse).Rows.Count - 1
+        main.DtClassesInt.Rows(main.SelectedClass).Item(28) = selectedLesson
+        NewLesson = "no"
+        FillBoxes()
+        PopulateCMBUnits()
+        PopulateCMBLessons()
+        main.ApplyLP()
+        main.SaveClass()
+    End Sub
+
+    'a course travels as a lesson plan file (*.lp): DtImpExpLP holds its lessons
+    Private Sub BtnExport_Click(sender As Object, e As EventArgs) Handles BtnExport.Click
+        sfdSave.InitialDirectory = main.CD + "\courses\" + main.DtClassesStr.Rows(main.SelectedClass)(1)
+        sfdSave.FileName = TxtCourse.Text
+        sfdSave.Filter = "Lesson Plans|*.lp"
+        If sfdSave.ShowDialog() = DialogResult.OK And sfdSave.FileName.Length > 0 Then
+            main.DtImpExpLP.Clear()
+            For i As Integer = 0 To main.DtCourses(SelectedCourse).Rows.Count - 1
+                main.DtImpExpLP.Rows.Add(main.DtCourses(SelectedCourse).Rows(i).ItemArray)
+            Next
+            If IO.File.Exists(sfdSave.FileName) Then IO.File.Delete(sfdSave.FileName)
+            main.DsImpExpLP.WriteXml(sfdSave.FileName)
+        End If
+    End Sub
+    Private Sub BtnImport_Click(sender As Object, e As EventArgs) Handles BtnImport.Click
+        ofdLesson.InitialDirectory = main.CD + "\courses\" + main.DtClassesStr.Rows(main.SelectedClass)(1)
+        ofdLesson.FileName = ""
+        ofdLesson.Filter = "Lesson Plans|*.lp|All Files|*.*"
+        If ofdLesson.ShowDialog() = DialogResult.OK Then
+            main.DtImpExpLP.Clear()
+            Try
+                main.DsImpExpLP.ReadXml(ofdLesson.FileName)
+            Catch
+            End Try
+            If main.DtImpExpLP.Rows.Count = 0 Then
+                MsgBox("This file may not be a lesson plan file (*.lp)")
+                Exit Sub
+            End If
+            ' the file's lessons take the place of the course's
+            main.DtCourses(SelectedCourse).Rows.Clear()
+            For i As Integer = 0 To main.DtImpExpLP.Rows.Count - 1
+                main.DtCourses(SelectedCourse).Rows.Add(main.DtImpExpLP.Rows(i).ItemArray)
+            Next
+            main.DtClassesInt.Rows(main.SelectedClass).Item(28) = 0
+            NewLesson = "no"
+            FillBoxes()
+            PopulateCMBUnits()
+            PopulateCMBLessons()
+            main.ApplyLP()
+            main.SaveClass()
+        End If
+    End Sub
+
+    'the eight course slots (main.DtCourseNames, a free one is named "Course"): a new name renames the
+    'course for its classes, an empty name deletes its lessons and frees the slot
+    Private Sub BtnRenameDelete_Click(sender As Object, e As EventArgs) Handles BtnRenameDelete.Click
+        Dim courses As String = ""
+        For i As Integer = 0 To 7
+            courses = courses & (i + 1) & "  " & main.DtCourseNames.Rows(i)(0) & Environment.NewLine
+        Next
+        Dim pick As String = InputBox(courses & "Number of the course to rename or delete:", "Rename/Delete Courses")
+        If Not IsNumeric(pick) Then Exit Sub
+        Dim slot As Integer = CInt(pick) - 1
+        If slot < 0 Or slot > 7 Then Exit Sub
+        Dim oldName As String = main.DtCourseNames.Rows(slot)(0)
+        Dim newName As String = InputBox("New name for " & oldName & Environment.NewLine & "(empty: delete the course and its lessons)", "Rename/Delete Courses", oldName).Trim
+        If newName = "" Then
+            If MsgBox("Delete " & oldName & " and all its lessons?", MsgBoxStyle.YesNo, "") = MsgBoxResult.No Then Exit Sub
+            main.DtCourses(slot).Rows.Clear()
+            main.DtCourses(slot).Rows.Add(main.StartingDtCourses)
+            main.DtCourseNames.Rows(slot)(0) = "Course"
+            ' its classes look for a course again (LpLoad)
+            For c As Integer = 0 To 7
+                If main.DtClassesInt.Rows(c)(37) = slot Then
+                    main.DtClassesInt.Rows(c)(37) = 8
+                    main.DtClassesInt.Rows(c)(28) = 0
+                End If
+            Next
+        ElseIf newName <> oldName Then
+            main.DtCourseNames.Rows(slot)(0) = newName
+            For c As Integer = 0 To 7
+                If main.DtClassesInt.Rows(c)(37) = slot Then main.DtClassesStr.Rows(c)(1) = newName
+            Next
+        Else
+            Exit Sub
+        End If
+        NewLesson = "no"
+        LpLoad()
+        main.ApplyLP()
+        main.SaveClass()
+    End Sub
+
+    'the flash card and practice files of the lesson, kept relative to CD as Selectcards stores them
+    Private Sub PicBrowseFlash_Click(sender As Object, e As EventArgs) Handles picBrowseFlash.Click, picBrowseWarmups.Click
+        Dim openfile As New OpenFileDialog With {
+            .InitialDirectory = main.CD + main.DtClassesStr.Rows(main.SelectedClass)(10),
+            .Filter = "xml Files|*.xml|qna Files|*.qna|All Files|*.*"
+        }
+        If openfile.ShowDialog() = DialogResult.OK Then
+            If sender Is picBrowseFlash Then
+                RtbFlashFile.Text = openfile.FileName.Replace(main.CD, "")
+            Else
+                RtbPracticeFile.Text = openfile.FileName.Replace(main.CD, "")
+            End If
+        End If
+    End Sub
+
 End Class

@@ -281,4 +281,63 @@ Partial Class LessonPlanning
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' Advances activity Cpic's phone level 0 → 1 → 2 → 0 (red, yellow, green) and updates its
+    ''' icon, written straight into the course table row as TogglePics does.
+    ''' </summary>
+    Private Sub ToggleCellPics(ByVal Cpic)
+        If main.DtCourses(SelectedCourse).Rows(selectedLesson).Item(Cpic + 41) = 0 Then
+            main.DtCourses(SelectedCourse).Rows(selectedLesson).Item(Cpic + 41) = 1
+            PicCell(Cpic).Image = My.Resources.CellYellow
+        Else
+            If main.DtCourses(SelectedCourse).Rows(selectedLesson).Item(Cpic + 41) = 1 Then
+                main.DtCourses(SelectedCourse).Rows(selectedLesson).Item(Cpic + 41) = 2
+                PicCell(Cpic).Image = My.Resources.CellGreen
+            Else
+                main.DtCourses(SelectedCourse).Rows(selectedLesson).Item(Cpic + 41) = 0
+                PicCell(Cpic).Image = My.Resources.CellRed
+            End If
+        End If
+    End Sub
+    Private Sub PicTalk_Click(sender As Object, e As EventArgs) Handles PicTalk0.Click, PicTalk1.Click, PicTalk2.Click, PicTalk3.Click, PicTalk4.Click, PicTalk5.Click, PicTalk6.Click, PicTalk7.Click
+        TogglePics(Array.IndexOf(PicTalk, sender))
+    End Sub
+    Private Sub PicCell_Click(sender As Object, e As EventArgs) Handles PicCell0.Click, PicCell1.Click, PicCell2.Click, PicCell3.Click, PicCell4.Click, PicCell5.Click, PicCell6.Click, PicCell7.Click
+        ToggleCellPics(Array.IndexOf(PicCell, sender))
+    End Sub
+
+    'each activity list offers the activity names used anywhere in the course; the texts stay
+    Private Sub PopulateActivities()
+        For i As Integer = 0 To 7
+            Dim activityText As String = CbActivities(i).Text
+            CbActivities(i).Items.Clear()
+            For r As Integer = 0 To main.DtCourses(SelectedCourse).Rows.Count - 1
+                For a As Integer = 4 To 11
+                    Dim activity As String = main.DtCourses(SelectedCourse).Rows(r).Item(a)
+                    If activity = "" Or CbActivities(i).Items.Contains(activity) Then Continue For
+                    CbActivities(i).Items.Add(activity)
+                Next
+            Next
+            CbActivities(i).Text = activityText
+        Next
+    End Sub
+
+    'Double-Click Enlarge (descriptions) and Right-Click Enlarge (reflection); again to shrink
+    Private Sub RtbActivity_DoubleClick(sender As Object, e As EventArgs) Handles RtbActivity0.DoubleClick, RtbActivity1.DoubleClick, RtbActivity2.DoubleClick, RtbActivity3.DoubleClick, RtbActivity4.DoubleClick, RtbActivity5.DoubleClick, RtbActivity6.DoubleClick, RtbActivity7.DoubleClick
+        EnlargeBox(sender)
+    End Sub
+    Private Sub RtbReflection_MouseDown(sender As Object, e As MouseEventArgs) Handles RtbReflection.MouseDown
+        If e.Button = MouseButtons.Right Then EnlargeBox(RtbReflection)
+    End Sub
+    Private Sub EnlargeBox(box As RichTextBox)
+        If resized = "small" Then
+            box.Height = TxtCourse.Height * 5
+            box.BringToFront()
+            resized = "big"
+        Else
+            box.Height = TxtCourse.Height
+            resized = "small"
+        End If
+    End Sub
 End Class

@@ -68,7 +68,7 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub TmiReverse_Click(sender As Object, e As EventArgs)
+    Private Sub TmiReverse_Click(sender As Object, e As EventArgs) Handles TmiReverse.Click
         If Not tmiReverse.Checked Then
             tmiReverse.Checked = True
             ' Column 64 holds the current mode, and each of modes 0 to 3 keeps its own reverse
@@ -220,7 +220,7 @@ Partial Public Class main
             Collapse()
         End If
     End Sub
-    Private Sub Main_Resize(sender As Object, e As EventArgs)
+    Private Sub Main_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
         If Me.WindowState = FormWindowState.Maximized Then
             formX = Me.Location.X
@@ -260,7 +260,7 @@ Partial Public Class main
             End If
         End If
     End Sub
-    Private Sub Main_Move(sender As Object, e As EventArgs)
+    Private Sub Main_Move(sender As Object, e As EventArgs) Handles Me.Move
         Me.HorizontalScroll.Value = 0
         Me.VerticalScroll.Value = 0
     End Sub
@@ -458,7 +458,7 @@ Partial Public Class main
         Me.Btn5050.Visible = False
         WhiteBoard = "no"
         If whiteboardloaded = "yes" Then
-
+            SaveWhiteBoard()
         End If
         TextAreaOn = "no"
 
@@ -479,7 +479,7 @@ Partial Public Class main
         TxtStudentSS = 40
     End Sub
 
-    Private Sub TmiHideSelectedstudents_Click(sender As Object, e As EventArgs)
+    Private Sub TmiHideSelectedstudents_Click(sender As Object, e As EventArgs) Handles TmiClearStudents.Click
         HideSeats()
         ' Only the first 10 entries are reset, so wuPrevSS must hold at least 10 items.
         For j = 0 To 9

@@ -307,7 +307,7 @@ Partial Public Class main
             ShowingAnswers(x) = 0
         Next
     End Sub
-    Private Sub Main_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Main_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' The modifiers must be exactly Ctrl and Shift. Adding Alt does not toggle the menu.
         If e.KeyCode = Keys.T AndAlso e.Modifiers = (Keys.Shift Or Keys.Control) Then
             If TmiTest.Visible = False Then

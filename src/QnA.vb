@@ -62,7 +62,7 @@ Public Class QnA
     End Sub
     Private Sub Fillboxes()
         DgvQnA.Rows.Clear()
-        For rws As Integer = 0 To main.DtQnACourse.Rows.Count - 2
+        For rws As Integer = 0 To main.DtQnACourse.Rows.Count - 1
             DgvQnA.Rows.Add(New String() {main.DtQnACourse.Rows(rws).Item(0), main.DtQnACourse.Rows(rws).Item(1), main.DtQnACourse.Rows(rws).Item(2), main.DtQnACourse.Rows(rws).Item(3), main.DtQnACourse.Rows(rws).Item(4), main.DtQnACourse.Rows(rws).Item(5), main.DtQnACourse.Rows(rws).Item(6)})
         Next
         Renumber()
@@ -599,7 +599,7 @@ Public Class QnA
 
         ' DtQnACourse was cleared above, so the duplicate scan only sees rows taken from the grid
         ' earlier in this loop. Rows hidden by a filter are saved too.
-        For cbl = 0 To DgvQnA.Rows.Count - 1
+        For cbl = 0 To DgvQnA.Rows.Count - 2
 
             For Ck = 0 To main.DtQnACourse.Rows.Count - 1
                 ' A grid row is dropped when a row already added in this pass has the same

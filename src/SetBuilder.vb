@@ -22,6 +22,8 @@ Public Class SetBuilder
         ' First, read the xml file that contains all the details of the Unit, Lesson, Custom names
         ' (course file name, practice file name, test file name etc.)
         If File.Exists("DsLessonPlans.xml") Then
+            ' ReadXml adds rows to the tables, so they are emptied first
+            main.DsLessonPlanner.Clear()
             main.DsLessonPlanner.ReadXml("DsLessonPlans.xml")
         End If
         txtCourse.Text = main.DtClassesStr.Rows(main.SelectedClass)(1)
@@ -238,7 +240,7 @@ Public Class SetBuilder
                 ' Each pass depends only on a.Count, so every pass assigns the same values. Fields
                 ' after the second are dropped, and tabs = 1 marks the line so it is counted in
                 ' flashNo.
-                For Each tab In a
+                For Each fld In a
                     If a.Count = 1 Then                                       ' if there is only one field,
                         strQuestion = a(0)                                    ' assign this to the strQuestion
                         strAnswer = ""                                        ' and no answer string

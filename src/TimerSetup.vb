@@ -17,6 +17,7 @@ Public Class TimerSetup
             main.hold61 = CInt(NudChallengeSeconds.Value)
             main.hold62 = CInt(NudPrepMinutes.Value)
             main.hold63 = CInt(NudPrepSeconds.Value)
+            main.TimersHeld = "yes"
         End If
         ' This is the exact opposite of the condition above, so exactly one of the two branches
         ' runs.
@@ -60,9 +61,9 @@ Public Class TimerSetup
                 main.timerMinutes = main.DtClassesInt.Rows(c).Item(16)
                 main.timerSeconds = main.DtClassesInt.Rows(c).Item(17)
                 If CbBreaks.Checked = True Then
-                    main.DtClassesStr.Rows(c).Item(22) = "yes"
+                    main.DtClassesStr.Rows(c).Item(21) = "yes"
                 Else
-                    main.DtClassesStr.Rows(c).Item(22) = "no"
+                    main.DtClassesStr.Rows(c).Item(21) = "no"
                 End If
             Next
         Else
@@ -81,9 +82,9 @@ Public Class TimerSetup
             main.timerMinutes = main.DtClassesInt.Rows(main.SelectedClass).Item(16)
             main.timerSeconds = main.DtClassesInt.Rows(main.SelectedClass).Item(17)
             If CbBreaks.Checked = True Then
-                main.DtClassesStr.Rows(main.SelectedClass).Item(22) = "yes"
+                main.DtClassesStr.Rows(main.SelectedClass).Item(21) = "yes"
             Else
-                main.DtClassesStr.Rows(main.SelectedClass).Item(22) = "no"
+                main.DtClassesStr.Rows(main.SelectedClass).Item(21) = "no"
             End If
         End If
 

@@ -157,7 +157,7 @@ Partial Public Class main
         SetTimerTimes()
         tmrTimer.Start()       'starts computer clock
     End Sub
-    Private Sub TmiSetStart_Click(sender As Object, e As EventArgs) Handles TmiSetTimersRc.Click
+    Private Sub TmiSetStart_Click(sender As Object, e As EventArgs) Handles TmiSetTimersRc.Click, TmiSetTimer.Click, tmiSetStart.Click
         TimerSetup.ShowDialog()
         TimerSetup.BringToFront()
     End Sub
@@ -240,13 +240,13 @@ Partial Public Class main
         DisplayTime()
     End Sub
 
-    Private Sub LblBell_Click(sender As Object, e As EventArgs)
+    Private Sub LblBell_Click(sender As Object, e As EventArgs) Handles lblBell.Click
         BellSchedules.Show()
         BellSchedules.BringToFront()
         BSOpen = 1
     End Sub
 
-    Private Sub EditSchedulesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EditSchedulesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditSchedulesToolStripMenuItem.Click
         BellSchedules.Show()
         BellSchedules.BringToFront()
         BSOpen = 1
@@ -263,7 +263,7 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub TmiLessonPlanner_Click(sender As Object, e As EventArgs)
+    Private Sub TmiLessonPlanner_Click(sender As Object, e As EventArgs) Handles tmiLessonPlanner.Click
         ' A course name is required first. With an empty name, Class Options is opened instead and
         ' the planner is not shown.
         If DtClassesStr.Rows(SelectedClass).Item(1) = "" Then
@@ -277,14 +277,14 @@ Partial Public Class main
         LessonPlanning.BringToFront()
         LPOpen = 1
     End Sub
-    Private Sub SetBuilderToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub SetBuilderToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SetBuilderToolStripMenuItem1.Click
         PlaySoundEffect(18, 12)
         SetBuilder.ShowDialog()
         SetBuilder.BringToFront()
         SBOpen = 1
     End Sub
 
-    Private Sub TmiQnA_Click(sender As Object, e As EventArgs)
+    Private Sub TmiQnA_Click(sender As Object, e As EventArgs) Handles tmiQnA.Click
         If DtClassesStr.Rows(SelectedClass).Item(1) = "" Then
             MsgBox("You must provide a course name in Class Options first")
             PlaySoundEffect(18, 12)
@@ -316,25 +316,25 @@ Partial Public Class main
         SetBellTime()
         PlaySoundEffect(18, 12)
     End Sub
-    Private Sub TmiScheduleA_Click(sender As Object, e As EventArgs)
+    Private Sub TmiScheduleA_Click(sender As Object, e As EventArgs) Handles tmiScheduleA.Click
         ChangeSchedules(0)
     End Sub
-    Private Sub TmiScheduleB_Click(sender As Object, e As EventArgs)
+    Private Sub TmiScheduleB_Click(sender As Object, e As EventArgs) Handles tmiScheduleB.Click
         ChangeSchedules(1)
     End Sub
-    Private Sub TmiScheduleC_Click(sender As Object, e As EventArgs)
+    Private Sub TmiScheduleC_Click(sender As Object, e As EventArgs) Handles tmiScheduleC.Click
         ChangeSchedules(2)
     End Sub
-    Private Sub TmiScheduleD_Click(sender As Object, e As EventArgs)
+    Private Sub TmiScheduleD_Click(sender As Object, e As EventArgs) Handles tmiScheduleD.Click
         ChangeSchedules(3)
     End Sub
-    Private Sub TmiScheduleE_Click(sender As Object, e As EventArgs)
+    Private Sub TmiScheduleE_Click(sender As Object, e As EventArgs) Handles tmiScheduleE.Click
         ChangeSchedules(4)
     End Sub
-    Private Sub TmiScheduleF_Click(sender As Object, e As EventArgs)
+    Private Sub TmiScheduleF_Click(sender As Object, e As EventArgs) Handles tmiScheduleF.Click
         ChangeSchedules(5)
     End Sub
-    Private Sub TmiScheduleG_Click(sender As Object, e As EventArgs)
+    Private Sub TmiScheduleG_Click(sender As Object, e As EventArgs) Handles tmiScheduleG.Click
         ChangeSchedules(6)
     End Sub
     Private Sub TmiScheduleH_Click(sender As Object, e As EventArgs) Handles tmiScheduleH.Click
@@ -401,13 +401,13 @@ Partial Public Class main
         txtStudent.SelectionStart = txtStudent.Text.Length
     End Sub
     '================================ TOOL MENU ====================================
-    Private Sub TmiRenameLayouts_Click(sender As Object, e As EventArgs) Handles tmiRenameLayouts.Click
+    Private Sub TmiRenameLayouts_Click(sender As Object, e As EventArgs) Handles tmiRenameLayouts.Click, TmiRenameA.Click, TmiRenameB.Click, TmiRenameC.Click, TmiRenameD.Click, TmiRenameE.Click, TmiRenameF.Click, TmiRenameG.Click, TmiRenameH.Click
         RenameLayouts.ShowDialog()
         RenameLayouts.BringToFront()
         RenameOpen = 1
     End Sub
 
-    Private Sub PicBalloons_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub PicBalloons_MouseDown(sender As Object, e As MouseEventArgs) Handles picBalloons.MouseDown
         'bday parties
         If e.Button = MouseButtons.Left Then
             ' The birthday spinner only toggles when more than one birthday remains. Silver marks
@@ -436,7 +436,7 @@ Partial Public Class main
         End If
     End Sub
 
-    Private Sub PicBalloons_doubleclick(sender As Object, e As EventArgs)
+    Private Sub PicBalloons_doubleclick(sender As Object, e As EventArgs) Handles picBalloons.DoubleClick
         If HappyBirthdaySong = "no" Then
             HappyBirthdaySong = "yes"
             PlaySoundEffect(29, 18)
@@ -463,6 +463,7 @@ Partial Public Class main
         If e.Button = MouseButtons.Right Then
 
             SelectedRule = 8
+            RepopulateCmsDeduct(8)
             ' The menu is shifted left by its own width so it opens to the left of the cursor.
             CmsExit.Show(Control.MousePosition.X - CmsExit.Width, Control.MousePosition.Y)
         End If
@@ -492,12 +493,13 @@ Partial Public Class main
         'If "no challenge for the class", then set image to small at once
         If fullFlash = "no" And warmupsOn = "no" And TextAreaOn = "no" Then PictureSetter()
     End Sub
-    Private Sub PicCellPhone_mousedown(sender As Object, e As MouseEventArgs)
+    Private Sub PicCellPhone_mousedown(sender As Object, e As MouseEventArgs) Handles picCellPhone.MouseDown
         If e.Button = MouseButtons.Left Then
             ToggleCell()
         End If
         If e.Button = MouseButtons.Right Then
             SelectedRule = 11
+            RepopulateCmsDeduct(11)
             CmsDeduct.Show(Control.MousePosition.X - CmsDeduct.Width, Control.MousePosition.Y)
         End If
     End Sub
@@ -653,7 +655,7 @@ Partial Public Class main
             CmsDeduct.Show(Control.MousePosition.X - CmsDeduct.Width, Control.MousePosition.Y)
         End If
     End Sub
-    Private Sub PicBell__mousedown(sender As Object, e As MouseEventArgs)
+    Private Sub PicBell__mousedown(sender As Object, e As MouseEventArgs) Handles picBell.MouseDown
         If e.Button = MouseButtons.Left Then
             NoBell()
         End If

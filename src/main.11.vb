@@ -12,7 +12,7 @@ Partial Public Class main
     '    ''register variables, the shared program variables
 
     ' this opens the students view when selected
-    Private Sub TmiViewNormal_Click(sender As Object, e As EventArgs)
+    Private Sub TmiViewNormal_Click(sender As Object, e As EventArgs) Handles tmiViewNormal.Click
         If fullFlash = "no" And warmupsOn = "no" And TextAreaOn = "no" Then
             PictureSetter()
         End If
@@ -209,7 +209,7 @@ Partial Public Class main
         End If
     End Sub
 
-    Private Sub PicCalendar_Click(sender As Object, e As EventArgs)
+    Private Sub PicCalendar_Click(sender As Object, e As EventArgs) Handles picCalendar.Click
         If tmrDates.Enabled = True Then
             tmrDates.Stop()
         Else
@@ -573,11 +573,11 @@ Partial Public Class main
 
         End If
     End Sub
-    Private Sub TmiFlash1Line_Click(sender As Object, e As EventArgs) Handles TmiFlash1Line.Click
+    Private Sub TmiFlash1Line_Click(sender As Object, e As EventArgs) Handles TmiFlash1Line.Click, TmiViewWhiteboardOrFlash.Click
         FlashWhite1Line()
     End Sub
 
-    Private Sub TmiHideSequenceNumbers_Click(sender As Object, e As EventArgs)
+    Private Sub TmiHideSequenceNumbers_Click(sender As Object, e As EventArgs) Handles TmiHideSequenceNumbers.Click
         If DtClassesInt.Rows(SelectedClass)(64) = 0 Then DtClassesInt.Rows(SelectedClass)(68) = 0
         If DtClassesInt.Rows(SelectedClass)(64) = 1 Then DtClassesInt.Rows(SelectedClass)(65) = 0
         If DtClassesInt.Rows(SelectedClass)(64) = 2 Then DtClassesInt.Rows(SelectedClass)(72) = 0

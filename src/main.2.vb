@@ -175,7 +175,7 @@ Partial Public Class main
             lbCalendarPrevious = lbCalendarCurrent
         End If
     End Sub
-    Private Sub LbBdays_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub LbBdays_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbBdays.SelectedIndexChanged
         DeselectBday()
     End Sub
     Private Sub DeselectBday()
@@ -398,7 +398,7 @@ Partial Public Class main
         lbBdays.BackColor = Color.White
     End Sub
 
-    Private Sub TmrBdays_Tick(sender As Object, e As EventArgs)
+    Private Sub TmrBdays_Tick(sender As Object, e As EventArgs) Handles tmrBdays.Tick
         nextseconds += 1
         ' The view advances on every fourth tick only.
         If nextseconds >= 4 Then

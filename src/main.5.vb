@@ -30,6 +30,7 @@ Partial Public Class main
         '-----------------------------------
 
         LbTargets.Font = New Font("Microsoft Sans Serif", DtClassesInt.Rows(SelectedClass)(12), FontStyle.Bold)
+        LbTargets.ItemHeight = LbTargets.Font.Height
         LbTargets.Location = New Point(picTarget.Location.X + picTarget.Width, picTarget.Location.Y)
         LbTargets.MinimumSize = New System.Drawing.Size(0, 0)
         ' The icon plus list fill the left half of PicHidden's right edge. Example: right edge
@@ -68,6 +69,7 @@ Partial Public Class main
         picCalendar.Visible = True
 
         lbCalendar.Font = New Font("Microsoft Sans Serif", DtClassesInt.Rows(SelectedClass)(12), FontStyle.Bold)
+        lbCalendar.ItemHeight = lbCalendar.Font.Height
         lbCalendar.MinimumSize = New System.Drawing.Size(0, 0)
         ' The calendar list matches the targets list so both halves of the upper row are the same
         ' size.
@@ -107,6 +109,7 @@ Partial Public Class main
         PicActivity.Visible = True
 
         LbActivities.Font = New Font("Microsoft Sans Serif", DtClassesInt.Rows(SelectedClass)(12), FontStyle.Bold)
+        LbActivities.ItemHeight = LbActivities.Font.Height
         LbActivities.Location = New Point(PicActivity.Location.X + PicActivity.Width, PicActivity.Location.Y)
         LbActivities.MinimumSize = New System.Drawing.Size(0, 0)
         LbActivities.Size = New System.Drawing.Size(LbTargets.Size)
@@ -172,6 +175,7 @@ Partial Public Class main
         picBalloons.Visible = True
 
         lbBdays.Font = New Font("Microsoft Sans Serif", DtClassesInt.Rows(SelectedClass)(12), FontStyle.Bold)
+        lbBdays.ItemHeight = lbBdays.Font.Height
         lbBdays.Location = New Point(picBalloons.Location.X + picBalloons.Width, picBalloons.Location.Y)
         lbBdays.MinimumSize = New System.Drawing.Size(0, 0)
         ' The timer label, balloons and birthday list together take lbCalendar's width.
@@ -360,7 +364,7 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub Main_Mousedown(sender As Object, e As MouseEventArgs)
+    Private Sub Main_Mousedown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         'this is an enlarged picture of a student -- press mouse anywhere on screen to hide picture
         If e.Button = MouseButtons.Left Then
             If warmupsOn = "no" And fullFlash = "no" And TextAreaOn = "no" And enlarged = "yes" Then
@@ -486,7 +490,7 @@ Partial Public Class main
             End If
         End If
     End Sub
-    Private Sub LbBdays_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub LbBdays_MouseDown(sender As Object, e As MouseEventArgs) Handles lbBdays.MouseDown
         If e.Button = MouseButtons.Right Then
             ' The menu opens with its right edge at the cursor.
             cmsBirthdays.Show((MousePosition.X - cmsBirthdays.Width), MousePosition.Y)
@@ -523,7 +527,7 @@ Partial Public Class main
         End If
     End Sub
 
-    Private Sub PicFillTarget_Click(sender As Object, e As MouseEventArgs)
+    Private Sub PicFillTarget_Click(sender As Object, e As MouseEventArgs) Handles picFillTarget.MouseClick
         CollapseTargets()
     End Sub
     Private Sub CollapseTargets()
@@ -541,7 +545,7 @@ Partial Public Class main
             TmrTargets.Start()
         End If
     End Sub
-    Private Sub PicFillCalendar_Click(sender As Object, e As MouseEventArgs)
+    Private Sub PicFillCalendar_Click(sender As Object, e As MouseEventArgs) Handles PicFillCalendar.MouseClick
         CollapseCalendar()
     End Sub
     Private Sub CollapseCalendar()
@@ -557,7 +561,7 @@ Partial Public Class main
             tmrDates.Start()
         End If
     End Sub
-    Private Sub PicFillActivities_Click(sender As Object, e As MouseEventArgs)
+    Private Sub PicFillActivities_Click(sender As Object, e As MouseEventArgs) Handles PicFillActivities.MouseClick
         CollapseActivities()
     End Sub
     Private Sub CollapseActivities()
@@ -572,7 +576,7 @@ Partial Public Class main
             DeselectActivity()
         End If
     End Sub
-    Private Sub PicFillBdays_Click(sender As Object, e As MouseEventArgs)
+    Private Sub PicFillBdays_Click(sender As Object, e As MouseEventArgs) Handles PicFillBdays.MouseClick
         If ResizedBdays = "large" Then
             ' The scroll position is saved before shrinking so the next expand reopens at the same
             ' place.

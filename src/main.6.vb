@@ -7,7 +7,7 @@ Partial Public Class main
 
     ''' <summary>
     ''' Each seatNN double-click stores NN as selectedSeat, the index shared by seats, GbSeats and
-    ''' the per-class table rows 0 to 39, then opens the profile; no handler here selects index 0.
+    ''' the per-class table rows 0 to 39, then opens the profile (seat00's is in main.Seats.vb).
     ''' </summary>
     Private Sub Seat01_doubleclick(sender As Object, e As EventArgs) Handles seat01.DoubleClick
         selectedSeat = 1
@@ -213,13 +213,14 @@ Partial Public Class main
         StudentProfile.BringToFront()
     End Sub
 
-    Private Sub Main_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub Main_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         'This is an incomplete system flow to make sure students are put away
         If MainLoad = "yes" Then
             For z = 0 To 39
                 If DtPoints(SelectedClass).Rows(z)(10) = 1 Then ClassClosedStudentsOut = "yes"
             Next
             ClassClosedStudentsOut = "no"
+            If whiteboardloaded = "yes" Then SaveWhiteBoard()
             SaveClass()
         End If
     End Sub
@@ -260,6 +261,7 @@ Partial Public Class main
                 PutSelectedSeatBack(selectedSeat)
             End If                                              'puts selected seat back to original color and size
             SelectNextSeat()                                    'chooses next random student with no selected points and no part points
+            If selectedSeat = -1 Then Exit Sub                  'nobody left to pick
             ' currentStudent records the first seat enlarged since enlarged was last reset to
             ' "no".
             If enlarged = "no" Then

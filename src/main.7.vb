@@ -164,7 +164,7 @@ Partial Public Class main
         EditEnabled = "no"
         TmiSaveEdit.Enabled = False
     End Sub
-    Private Sub BtnBack_mousedown(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub BtnBack_mousedown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles btnBack.MouseDown
         If e.Button = MouseButtons.Right And DtClassesInt.Rows(SelectedClass)(63) = 3 Then
             cmsStudentSelector.Show(Control.MousePosition.X, Control.MousePosition.Y)
             If fullFlash = "yes" Then
@@ -183,7 +183,7 @@ Partial Public Class main
             End If
         End If
     End Sub
-    Private Sub BtnForward_mousedown(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub BtnForward_mousedown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles btnForward.MouseDown
         If e.Button = MouseButtons.Right And DtClassesInt.Rows(SelectedClass)(63) = 3 Then
             If fullFlash = "yes" Then
                 ffPosition = "tl"
@@ -243,7 +243,7 @@ Partial Public Class main
             ChallengeAnd2on2()
         End If
     End Sub
-    Private Sub BtnPause_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnPause_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPause.Click
         If paused = "no" Then
             tmrFlash.Stop()
             paused = "yes"
@@ -258,7 +258,12 @@ Partial Public Class main
             btnPause.BackgroundImage = My.Resources.Pause
         End If
     End Sub
-    Private Sub BtnReverse_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtnReverse_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnReverse.Click
+        If flop = "normal" Then
+            flop = "flopped"
+        Else
+            flop = "normal"
+        End If
         Swapper()
     End Sub
     ''' <summary>
