@@ -27,12 +27,15 @@ Public Class GoldStarsAll
     End Sub
 
     Private Sub BtnYes_Click(sender As Object, e As EventArgs) Handles BtnYes.Click
+        ' TrackRule acts on the selected seat, which is put back afterwards.
+        Dim seat As Integer = main.selectedSeat
         For ss As Integer = 0 To 39
             If main.StudentPresent(ss) Then
                 main.selectedSeat = ss
                 main.TrackRule(21)
             End If
         Next
+        main.selectedSeat = seat
         Close()
     End Sub
 

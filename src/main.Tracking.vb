@@ -69,7 +69,6 @@ Partial Public Class main
         DtStudInt(SelectedClass).Rows(SelectedSeatUndoRule)(27) = 0
         SelectedSeatUndoRule = ss
         SelectedRuleUndoRule = rule
-        SelectedNormUndoRule = norm
         RuleUndo = normPoints
         StudstrItem7UndoRule = DtStudStr(SelectedClass).Rows(ss)(7)
         DtStudInt(SelectedClass).Rows(ss)(27) = rule
@@ -174,7 +173,7 @@ Partial Public Class main
             DtPoints(SelectedClass).Rows(ss)(23) += outSeconds
             DtPoints(SelectedClass).Rows(ss)(10) = 0
             DtExitLogs(SelectedClass).Rows(logRow)(3) = Format(Now, "hh:mm:ss tt")
-            DtExitLogs(SelectedClass).Rows(logRow)(4) = Format(outSeconds \ 60, "00") & ":" & Format(outSeconds Mod 60, "00")
+            DtExitLogs(SelectedClass).Rows(logRow)(4) = MinutesSeconds(outSeconds)
             DtStudInt(SelectedClass).Rows(ss)(25) = logRow
             ExitUndo = 2
         Else
@@ -206,11 +205,18 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
+    ''' "mm:ss", as the seat labels show exit and late times.
+    ''' </summary>
+    Private Function MinutesSeconds(seconds As Integer) As String
+        Return Format(seconds \ 60, "00") & ":" & Format(seconds Mod 60, "00")
+    End Function
+
+    ''' <summary>
     ''' Redraws a seat after an exit change: points, time out label and the out-of-room overlay.
     ''' </summary>
     Private Sub ShowExit(ss As Integer)
         Dim exitSeconds As Integer = DtStudInt(SelectedClass).Rows(ss)(17)
-        DtStudStr(SelectedClass).Rows(ss)(12) = Format(exitSeconds \ 60, "00") & ":" & Format(exitSeconds Mod 60, "00")
+        DtStudStr(SelectedClass).Rows(ss)(12) = MinutesSeconds(exitSeconds)
         lblPart(ss).Text = DtPoints(SelectedClass).Rows(ss)(4)
         Change1Border(ss)
         LocatePicElements(ss)
@@ -254,7 +260,7 @@ Partial Public Class main
             If DtPoints(SelectedClass).Rows(ss)(10) = 1 Then
                 StudentsOut += 1
                 Dim exitSeconds As Integer = DtStudInt(SelectedClass).Rows(ss)(17) + Now.TimeOfDay.TotalSeconds - DtStudInt(SelectedClass).Rows(ss)(15)
-                LblExit(ss).Text = Format(exitSeconds \ 60, "00") & ":" & Format(exitSeconds Mod 60, "00")
+                LblExit(ss).Text = MinutesSeconds(exitSeconds)
                 LblExit(ss).Visible = DtClassesStr.Rows(SelectedClass)(36) = "yes"
             End If
         Next

@@ -172,7 +172,8 @@ Public Class SeatsTests
         TestApp.Run(Sub() GetType(Control).GetMethod("OnDoubleClick", Flags).Invoke(TestApp.M.seat00, {EventArgs.Empty}))
         Assert.Equal(name0 & " 5", shown)
         Assert.Equal(7, Points(0, 4))
-        ' the same window opens again on another student
+        ' the same window opens again on another student (once the harness has seen it close)
+        TestApp.Wait(300)
         TestApp.Answer(Sub(f) shown = CType(f, GartaZo.StudentProfile).txtName.Text)
         OnSeat(SeatOf("Dee"), Function(m) m.tmiProfile)
         Assert.Equal("Dee", shown)

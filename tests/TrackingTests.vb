@@ -81,6 +81,9 @@ Public Class TrackingTests
     <Fact>
     Public Sub SignOutAndBackInIsInTheSignInOutLog()
         StartClass()
+        ' no exit restriction at the start and end of class, whatever the time of day
+        TestApp.Run(Sub() TestApp.M.DtConsequences.Rows(0)(8) = 0)
+        TestApp.Wait(1100)
         OnSeat(1, Function(m) m.TmiExit)
         Assert.Equal(1, Points(1, 10))
         TestApp.Wait(1100)
