@@ -65,6 +65,15 @@ Public Class DeductConfirm
 
         End If
 
+        NewDayDeductions()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The day's deductions for the selected class: on Yes, and at main's start for a class that
+    ''' "all classes" marked (column 55).
+    ''' </summary>
+    Public Sub NewDayDeductions()
         Dim anythingInBanss = "no"
         ' Scans the first 40 rows; bans are deducted only if some row has column 13 or 16 above
         ' zero.
@@ -83,8 +92,6 @@ Public Class DeductConfirm
 
         ' Runs after the loop, so the selected class always ends with column 55 at 0.
         main.DtClassesInt.Rows(main.SelectedClass).Item(55) = 0
-
-        Me.Close()
     End Sub
 
     Private Sub BtnNo_Click(sender As Object, e As EventArgs) Handles BtnNo.Click

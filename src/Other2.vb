@@ -21,7 +21,7 @@ Public Class Other2
         Norms.Clear()
         LbNorms.Items.Clear()
         For Each rule As Integer In {20, 28, 29, 30, 31, 32}
-            Dim title As String = main.DtRules(main.SelectedClass).Rows(If(rule = 20, 16, rule - 10))(0)
+            Dim title As String = main.DtRules(main.SelectedClass).Rows(main.NormRow(rule))(0)
             If title <> "" Then
                 Norms.Add(rule)
                 LbNorms.Items.Add(title)

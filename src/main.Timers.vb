@@ -110,7 +110,7 @@ Partial Public Class main
         Dim sign As String = ""
         If total < 0 Then sign = "-"
         total = Math.Abs(total)
-        LblTimer.Text = sign & Format(total \ 60, "00") & ":" & Format(total Mod 60, "00")
+        LblTimer.Text = sign & MinutesSeconds(total)
     End Sub
 
     Private Sub TmrTimer_Tick(sender As Object, e As EventArgs) Handles tmrTimer.Tick
@@ -221,7 +221,7 @@ Partial Public Class main
         ' counts only in class hours
         If ActivitySeconds > 0 And CurrentTime >= BeginClassTotSeconds And CurrentTime < EndClassTotSeconds Then
             ActivitySeconds -= 1
-            LblActTimer.Text = Format(ActivitySeconds \ 60, "00") & ":" & Format(ActivitySeconds Mod 60, "00")
+            LblActTimer.Text = MinutesSeconds(ActivitySeconds)
             If ActivitySeconds = 0 Then
                 If SuppressActivitySound <> "yes" Then PlaySoundEffect(0, 0)
                 NextActivity(1)

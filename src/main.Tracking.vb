@@ -39,7 +39,7 @@ Partial Public Class main
     ''' The DtRules row of a norm: exit, cell, food and talking follow their toolbar icon's level;
     ''' custom norms 28 to 32 and tardy 33 are rows 18 to 23.
     ''' </summary>
-    Private Function NormRow(rule As Integer) As Integer
+    Public Function NormRow(rule As Integer) As Integer
         Select Case rule
             Case 8 : Return DtClassesInt.Rows(SelectedClass)(35)
             Case 11 : Return 3 + DtClassesInt.Rows(SelectedClass)(32)

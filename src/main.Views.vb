@@ -98,9 +98,7 @@ Partial Public Class main
         Dim present As New List(Of Integer)
         For ss As Integer = 0 To 39
             DtStudInt(SelectedClass).Rows(ss).Item(13) = 0
-            If DtStudStr(SelectedClass).Rows(ss).Item(1) <> "empty" And DtStudInt(SelectedClass).Rows(ss).Item(1) = 0 And DtStudInt(SelectedClass).Rows(ss).Item(12) = 0 Then
-                present.Add(ss)
-            End If
+            If StudentPresent(ss) Then present.Add(ss)
         Next
         ReDim Order(present.Count)
         OrderNum = 0
@@ -166,20 +164,16 @@ Partial Public Class main
         rtbWhiteBoard.BringToFront()
         PicFont.BringToFront()
     End Sub
+    ''' <summary>
+    ''' With WhiteBoard "no" the text area is wanted, and its SetupRTF (Viewswap) keeps what is on
+    ''' the whiteboard and puts it back in its line, so nothing is left to do here.
+    ''' </summary>
     Private Sub SetupWhiteBoard()
         If WhiteBoard = "yes" Then
             ViewWhiteBoard()
             TextArea = 3
             TextAreaOn = "yes"
             rtbWhiteBoard.Focus()
-        Else
-            ' the text area is wanted: keep what is on the whiteboard and put it back in its line
-            If whiteboardloaded = "yes" Then SaveWhiteBoard()
-            If FlashWhite = "white" Then
-                ViewWhiteBoard()
-            Else
-                rtbWhiteBoard.Visible = False
-            End If
         End If
     End Sub
     Private Sub TmiWhiteBoard_Click(sender As Object, e As EventArgs) Handles tmiWhiteBoard.Click

@@ -9,19 +9,6 @@ Public Class PlansTests
         Next
     End Sub
 
-    Private Shared Function Said(text As String) As Boolean
-        Return TestApp.Dialogs.Any(Function(d) d.Contains(text))
-    End Function
-
-    Private Shared Function AllControls(c As Control) As List(Of Control)
-        Dim all As New List(Of Control)
-        For Each child As Control In c.Controls
-            all.Add(child)
-            all.AddRange(AllControls(child))
-        Next
-        Return all
-    End Function
-
     ''' <summary>Answers a file dialog with a full path (its file name box, then Save or Open).</summary>
     Private Shared Function FileDialog(file As String) As Action(Of Form)
         Return Sub(f)

@@ -1,10 +1,6 @@
 ' The start of the program: first run, Class Options, the licence, the new day, restore, save.
 Public Class StartTests
 
-    Private Shared Function Said(text As String) As Boolean
-        Return TestApp.Dialogs.Any(Function(d) d.Contains(text))
-    End Function
-
     <Fact>
     Public Sub FirstRunOpensClass0SeatingChartWithClockAndDate()
         Dim folder = TestApp.StartMain()

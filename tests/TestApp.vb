@@ -177,7 +177,17 @@ Public Module TestApp
         Throw New ArgumentException("no button " & buttonText & " in " & f.Name)
     End Sub
 
-    Private Function AllControls(c As Control) As List(Of Control)
+    ''' <summary>Whether a modal window seen so far (Dialogs) holds text.</summary>
+    Public Function Said(text As String) As Boolean
+        Return Dialogs.Any(Function(d) d.Contains(text))
+    End Function
+
+    ''' <summary>Raises MouseDown with button on a control, as a press on it does.</summary>
+    Public Sub Mouse(c As Control, button As MouseButtons)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(button, 1, 1, 1, 0)})
+    End Sub
+
+    Public Function AllControls(c As Control) As List(Of Control)
         Dim all As New List(Of Control)
         For Each child As Control In c.Controls
             all.Add(child)

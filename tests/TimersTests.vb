@@ -11,10 +11,6 @@ Public Class TimersTests
         Next
     End Sub
 
-    Private Shared Sub Mouse(c As Control, button As MouseButtons)
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(button, 1, 1, 1, 0)})
-    End Sub
-
     ''' <summary>Class 0's row of today's schedule: begin class, begin break, end break, end class.</summary>
     Private Shared Sub Bells(times As String)
         Dim row = M().DtSchedules(M().DtClassesInt.Rows(0)(36)).Rows(0)

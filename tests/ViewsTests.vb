@@ -4,10 +4,6 @@ Public Class ViewsTests
 
     Private Shared ReadOnly M As Func(Of GartaZo.main) = Function() TestApp.M
 
-    Private Shared Function Said(text As String) As Boolean
-        Return TestApp.Dialogs.Any(Function(d) d.Contains(text))
-    End Function
-
     ''' <summary>A .qna set: one line "unit|lesson|custom|difficulty|front|back|number|x" per card.</summary>
     Private Shared Function QnaSet(folder As String, name As String, ParamArray cards() As String) As String
         Dim file = Path.Combine(folder, name)
@@ -32,10 +28,6 @@ Public Class ViewsTests
     Private Shared Sub UseCards(file As String)
         M().DtClassesStr.Rows(0)(5) = file
         M().ReadCards()
-    End Sub
-
-    Private Shared Sub Mouse(c As Control, button As MouseButtons)
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(button, 1, 1, 1, 0)})
     End Sub
 
     Private Shared Sub Click(c As Control)
