@@ -485,6 +485,11 @@ Partial Public Class main
         For j = 0 To 9
             wuPrevSS(j) = 40
         Next
+        ' the practice slots' pictures go with them
+        For j = 0 To 4
+            picWuStudents(j).Image = Nothing
+            picWuStudentsx(j).Image = Nothing
+        Next
     End Sub
 
     Private Sub TmiYouTube_Click(sender As Object, e As EventArgs) Handles TmiYouTube.Click

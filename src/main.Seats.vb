@@ -49,7 +49,7 @@ Partial Public Class main
             seat16.MouseMove, seat17.MouseMove, seat18.MouseMove, seat19.MouseMove, seat20.MouseMove, seat21.MouseMove, seat22.MouseMove, seat23.MouseMove, _
             seat24.MouseMove, seat25.MouseMove, seat26.MouseMove, seat27.MouseMove, seat28.MouseMove, seat29.MouseMove, seat30.MouseMove, seat31.MouseMove, _
             seat32.MouseMove, seat33.MouseMove, seat34.MouseMove, seat35.MouseMove, seat36.MouseMove, seat37.MouseMove, seat38.MouseMove, seat39.MouseMove
-        If IsDragging Then
+        If IsDragging And e.Button = MouseButtons.Left Then
             Dim ss As Integer = SeatNumber(sender)
             ' Screen coordinates, as PicMove does: the panel moves under the cursor.
             EndPoint = seats(ss).PointToScreen(New Point(e.X, e.Y))
