@@ -257,7 +257,7 @@ Partial Public Class main
             DtStudInt(SelectedClass).Rows(ss)(14) = 1
             DtStudInt(SelectedClass).Rows(ss)(18) = late
             DtPoints(SelectedClass).Rows(ss)(34) += late
-            DtStudStr(SelectedClass).Rows(ss)(13) = Format(late \ 60, "00") & ":" & Format(late Mod 60, "00")
+            DtStudStr(SelectedClass).Rows(ss)(13) = MinutesSeconds(late)
             DtAttendanceLogs(SelectedClass).Rows.Add(DtStudStr(SelectedClass).Rows(ss)(1), Format(Now, "MM/dd/yyyy hh:mm tt"), "Tardy")
             TrackRule(33)
         Else
