@@ -35,10 +35,6 @@ Public Class InstallKey
         Me.Close()
     End Sub
 
-    Private Sub LblPurchase_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LblPurchase.LinkClicked
-        System.Diagnostics.Process.Start("https://gartazo.example/purchase/")
-    End Sub
-
     Private Sub RelativeSizing()
         Dim FontSmall As Integer
         Dim FontLarge As Integer
