@@ -151,13 +151,7 @@ Partial Public Class StudentProfile
         FillingBoxes = "yes"
         Dim c As Integer = main.SelectedClass
         Dim ss As Integer = main.selectedSeat
-        Dim path As String = main.DtStudStr(c).Rows(ss)(0)
-        If path.StartsWith("\") Or path.StartsWith("/") Then path = main.CD & path
-        If My.Computer.FileSystem.FileExists(path) Then
-            picStudentProfile.Image = Image.FromFile(path)
-        Else
-            picStudentProfile.Image = Image.FromFile("desk.jpg")
-        End If
+        picStudentProfile.Image = main.StudentPicture(ss)
         txtName.Text = main.DtStudStr(c).Rows(ss)(1)
         txtBDay.Text = main.DtStudStr(c).Rows(ss)(4).Replace(".", "/")
         nudPoints.Value = main.DtPoints(c).Rows(ss)(4)
@@ -306,9 +300,7 @@ Partial Public Class StudentProfile
 
     Private Sub PicStudentProfile_Click(sender As Object, e As EventArgs) Handles picStudentProfile.Click
         main.ChangePicture()
-        Dim path As String = main.DtStudStr(main.SelectedClass).Rows(main.selectedSeat)(0)
-        If path.StartsWith("\") Or path.StartsWith("/") Then path = main.CD & path
-        If My.Computer.FileSystem.FileExists(path) Then picStudentProfile.Image = Image.FromFile(path)
+        picStudentProfile.Image = main.StudentPicture(main.selectedSeat)
     End Sub
 
     ''' <summary>

@@ -367,7 +367,8 @@ Partial Public Class main
 
     ''' <summary>
     ''' The practice slot (wuPrevSS index: left 0 to 4, right 5 to 9), its picture, and the flash
-    ''' corner (FlashPrevSS index: picTL, picBL, picTR, picBR) the selector was opened on.
+    ''' corner (FlashPrevSS index: picTL, picBL, picTR, picBR) the selector was opened on, and the
+    ''' picture box of a corner slot.
     ''' </summary>
     Private Function WuSlot() As Integer
         If wuPosition = "right" Then Return whichWU + 5
@@ -383,8 +384,8 @@ Partial Public Class main
         Return Array.IndexOf(New String() {"tl", "bl", "tr", "br"}, ffPosition)
     End Function
 
-    Private Function FlashCorner() As PictureBox
-        Return New PictureBox() {picTL, picBL, picTR, picBR}(FlashSlot())
+    Private Function FlashCorner(slot As Integer) As PictureBox
+        Return New PictureBox() {picTL, picBL, picTR, picBR}(slot)
     End Function
 
     ''' <summary>
@@ -409,8 +410,8 @@ Partial Public Class main
         ElseIf ffPosition <> "top" Then
             If FlashPrevSS(FlashSlot()) <> 40 Then PutSelectedSeatBackhidden(FlashPrevSS(FlashSlot()))
             FlashPrevSS(FlashSlot()) = selectedSeat
-            FlashCorner().Image = StudentPicture(selectedSeat)
-            FlashCorner().Visible = True
+            FlashCorner(FlashSlot()).Image = StudentPicture(selectedSeat)
+            FlashCorner(FlashSlot()).Visible = True
         Else
             SelectParticipant()
             Exit Sub
@@ -477,7 +478,7 @@ Partial Public Class main
         ElseIf ffPosition <> "top" Then
             PutSelectedSeatBackhidden(FlashPrevSS(FlashSlot()))
             FlashPrevSS(FlashSlot()) = 40
-            FlashCorner().Image = Nothing
+            FlashCorner(FlashSlot()).Image = Nothing
         Else
             If warmupsOn = "no" And fullFlash = "no" And TextAreaOn = "no" And enlarged = "yes" And selectedSeat > -1 And selectedSeat < 40 Then
                 PutSelectedSeatBack(selectedSeat)
@@ -521,7 +522,6 @@ Partial Public Class main
 
     Private Sub TmiUnhideSeat_Click(sender As Object, e As EventArgs)
         UnhideSeat(sender.Tag)
-        PopulateCMSRandom()
         PopulateTmiUnhide()
         PopulateCmsStudentSelector()
     End Sub
@@ -530,7 +530,6 @@ Partial Public Class main
         For ss As Integer = 0 To 39
             If DtStudInt(SelectedClass).Rows(ss)(12) = 1 Then UnhideSeat(ss)
         Next
-        PopulateCMSRandom()
         PopulateTmiUnhide()
         PopulateCmsStudentSelector()
     End Sub

@@ -422,9 +422,8 @@ Partial Public Class main
         picBR.BringToFront()
     End Sub
     Private Sub Hideffstudents()
-        Dim corners() As PictureBox = {picTL, picBL, picTR, picBR}
         For i As Integer = 0 To 3
-            corners(i).Image = My.Resources.Right2
+            FlashCorner(i).Image = My.Resources.Right2
             If FlashPrevSS(i) <> 40 Then PutSelectedSeatBackhidden(FlashPrevSS(i))
         Next
     End Sub
@@ -433,7 +432,6 @@ Partial Public Class main
     ''' picked selectedSeat when column 63 is 2; otherwise a student not in a corner is picked here.
     ''' </summary>
     Private Sub ShowFlashStudent(slot As Integer)
-        Dim corners() As PictureBox = {picTL, picBL, picTR, picBR}
         If DtClassesInt.Rows(SelectedClass).Item(63) <> 2 Then
             EnoughFlashStudents()
             Dim candidates As New List(Of Integer)
@@ -449,9 +447,9 @@ Partial Public Class main
         End If
         If FlashPrevSS(slot) <> 40 And FlashPrevSS(slot) <> selectedSeat Then PutSelectedSeatBackhidden(FlashPrevSS(slot))
         FlashPrevSS(slot) = selectedSeat
-        corners(slot).Image = StudentPicture(selectedSeat)
-        corners(slot).Visible = True
-        corners(slot).BringToFront()
+        FlashCorner(slot).Image = StudentPicture(selectedSeat)
+        FlashCorner(slot).Visible = True
+        FlashCorner(slot).BringToFront()
         DtPoints(SelectedClass).Rows(selectedSeat).Item(0) += 1
         DtPoints(SelectedClass).Rows(selectedSeat).Item(4) += 1
         If Challenge = "yes" Then DtPoints(SelectedClass).Rows(selectedSeat).Item(2) += 1
@@ -462,7 +460,7 @@ Partial Public Class main
         Return DtStudInt(SelectedClass).Rows(ss).Item(1) = 0 And DtStudStr(SelectedClass).Rows(ss).Item(1) <> "empty" And DtStudInt(SelectedClass).Rows(ss).Item(11) = 0 And DtStudInt(SelectedClass).Rows(ss).Item(12) = 0 And DtStudInt(SelectedClass).Rows(ss).Item(26) = 0 And DtPoints(SelectedClass).Rows(ss).Item(10) = 0
     End Function
     ' the photo as PictureSetter loads it
-    Private Function StudentPicture(ss As Integer) As Image
+    Public Function StudentPicture(ss As Integer) As Image
         Dim path As String = DtStudStr(SelectedClass).Rows(ss).Item(0)
         If path.StartsWith("\") Or path.StartsWith("/") Then path = CD & path
         If My.Computer.FileSystem.FileExists(path) Then
@@ -671,12 +669,8 @@ Partial Public Class main
     ''' 5): one who is in no other slot and was not the slot's last one.
     ''' </summary>
     Private Sub ShowWUstudent()
-        Dim slot As Integer = whichWU
-        Dim pic As PictureBox = picWuStudents(whichWU)
-        If wuPosition = "right" Then
-            slot = whichWU + 5
-            pic = picWuStudentsx(whichWU)
-        End If
+        Dim slot As Integer = WuSlot()
+        Dim pic As PictureBox = WuSlotPicture()
         Dim prev As Integer = wuPrevSS(slot)
         wuPrevSS(slot) = 40
         Dim candidates As New List(Of Integer)

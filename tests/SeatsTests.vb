@@ -30,18 +30,6 @@ Public Class SeatsTests
         Return TestApp.Run(Function() New Point(CInt(TestApp.M.DtStudInt(0).Rows(ss)(4)), CInt(TestApp.M.DtStudInt(0).Rows(ss)(5))))
     End Function
 
-    Private Shared Function Points(ss As Integer, col As Integer) As Integer
-        Return TestApp.Run(Function() CInt(TestApp.M.DtPoints(0).Rows(ss)(col)))
-    End Function
-
-    ''' <summary>A seat menu item clicked on seat ss.</summary>
-    Private Shared Sub OnSeat(ss As Integer, item As Func(Of GartaZo.main, ToolStripItem))
-        TestApp.Run(Sub()
-                        TestApp.M.selectedSeat = ss
-                        item(TestApp.M).PerformClick()
-                    End Sub)
-    End Sub
-
     ''' <summary>Raises a mouse event (OnMouseDown, OnMouseMove, OnMouseUp) on a control.</summary>
     Private Shared Sub Mouse(control As Control, raise As String, button As MouseButtons, x As Integer, y As Integer)
         GetType(Control).GetMethod(raise, Flags).Invoke(control, {New MouseEventArgs(button, 1, x, y, 0)})

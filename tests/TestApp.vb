@@ -187,6 +187,19 @@ Public Module TestApp
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(button, 1, 1, 1, 0)})
     End Sub
 
+    ''' <summary>A seat menu item clicked on seat ss.</summary>
+    Public Sub OnSeat(ss As Integer, item As Func(Of GartaZo.main, ToolStripItem))
+        Run(Sub()
+                M.selectedSeat = ss
+                item(M).PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>DtPoints column col of seat ss in class 0.</summary>
+    Public Function Points(ss As Integer, col As Integer) As Integer
+        Return Run(Function() CInt(M.DtPoints(0).Rows(ss)(col)))
+    End Function
+
     Public Function AllControls(c As Control) As List(Of Control)
         Dim all As New List(Of Control)
         For Each child As Control In c.Controls

@@ -12,19 +12,6 @@ Public Class TrackingTests
                     End Sub)
     End Sub
 
-    ''' <summary>A seat menu item clicked on seat ss.</summary>
-    Private Shared Sub OnSeat(ss As Integer, item As Func(Of GartaZo.main, ToolStripItem))
-        TestApp.Run(Sub()
-                        TestApp.M.selectedSeat = ss
-                        item(TestApp.M).PerformClick()
-                    End Sub)
-    End Sub
-
-    ''' <summary>DtPoints column col of seat ss.</summary>
-    Private Shared Function Points(ss As Integer, col As Integer) As Integer
-        Return TestApp.Run(Function() CInt(TestApp.M.DtPoints(0).Rows(ss)(col)))
-    End Function
-
     ''' <summary>The rows of a log dialog's grid as "cell0|cell1|...", read when it opens.</summary>
     Private Shared Function GridOf(open As Action, grid As Func(Of Form, DataGridView)) As List(Of String)
         Dim rows As New List(Of String)
@@ -59,7 +46,7 @@ Public Class TrackingTests
         Assert.NotNull(TestApp.Run(Function() TestApp.M.seats(2).BackgroundImage))
         ' the toolbar star (left click) gives the whole class one
         TestApp.Answer(Sub(f) TestApp.Press(f, "Yes"))
-        TestApp.Run(Sub() GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(TestApp.M.PicGoldStar, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)}))
+        TestApp.Run(Sub() Mouse(TestApp.M.PicGoldStar, MouseButtons.Left))
         Assert.Equal({1, 1, 2}, {Points(0, 21), Points(1, 21), Points(2, 21)})
         TestApp.Run(Sub() TestApp.M.TmiClearGoldStars.PerformClick())
         Assert.Equal(0, Points(2, 26))
