@@ -350,9 +350,9 @@ Partial Public Class LessonPlanning
         }
         If openfile.ShowDialog() = DialogResult.OK Then
             If sender Is picBrowseFlash Then
-                RtbFlashFile.Text = openfile.FileName.Replace(main.CD, "")
+                RtbFlashFile.Text = main.StoredPath(openfile.FileName)
             Else
-                RtbPracticeFile.Text = openfile.FileName.Replace(main.CD, "")
+                RtbPracticeFile.Text = main.StoredPath(openfile.FileName)
             End If
         End If
     End Sub

@@ -766,14 +766,14 @@ Public Class SetBuilder
         If CbAddToCourse.Checked Then AddToCourse()
         ' Column 5 holds the flash set path relative to main.CD. If the saved set is the one in
         ' use, the cards are reloaded.
-        If main.DtClassesStr.Rows(main.SelectedClass)(5) = SetFile.Replace(main.CD, "") And main.fullFlash = "yes" Then
+        If main.DtClassesStr.Rows(main.SelectedClass)(5) = main.StoredPath(SetFile) And main.fullFlash = "yes" Then
             main.ReadCards()
             main.ViewFlash()
             If main.Challenge = "yes" Then main.ChallengeAnd2on2()
         End If
         ' Column 7 holds the practice set path. That set is reloaded the same way when warmups are
         ' on.
-        If main.DtClassesStr.Rows(main.SelectedClass)(7) = SetFile.Replace(main.CD, "") And main.warmupsOn = "yes" Then
+        If main.DtClassesStr.Rows(main.SelectedClass)(7) = main.StoredPath(SetFile) And main.warmupsOn = "yes" Then
             main.ReadWarmups()
             If main.MultipleChoice = "yes" Then
                 main.ShowMultipleChoice()
@@ -782,13 +782,13 @@ Public Class SetBuilder
             End If
         End If
         If cbUseNowFlash.Checked Then
-            main.DtClassesStr.Rows(main.SelectedClass)(5) = SetFile.Replace(main.CD, "")
-            main.DtCourses(main.cn).Rows(main.ln)(21) = SetFile.Replace(main.CD, "")
+            main.DtClassesStr.Rows(main.SelectedClass)(5) = main.StoredPath(SetFile)
+            main.DtCourses(main.cn).Rows(main.ln)(21) = main.StoredPath(SetFile)
             main.DtClassesInt.Rows(main.SelectedClass)(84) = 0
         End If
         If CbUseNowPractice.Checked Then
-            main.DtClassesStr.Rows(main.SelectedClass)(7) = SetFile.Replace(main.CD, "")
-            main.DtCourses(main.cn).Rows(main.ln)(23) = SetFile.Replace(main.CD, "")
+            main.DtClassesStr.Rows(main.SelectedClass)(7) = main.StoredPath(SetFile)
+            main.DtCourses(main.cn).Rows(main.ln)(23) = main.StoredPath(SetFile)
             main.DtClassesInt.Rows(main.SelectedClass)(29) = 1
         End If
         ' Called once after both checkbox updates, rather than once for each.
@@ -817,13 +817,13 @@ Public Class SetBuilder
             SetFile = dialogueSaveFile.FileName
             If CbAddToCourse.Checked Then AddToCourse()
             If cbUseNowFlash.Checked Then
-                main.DtClassesStr.Rows(main.SelectedClass)(5) = SetFile.Replace(main.CD, "")
-                main.DtCourses(main.cn).Rows(main.ln)(21) = SetFile.Replace(main.CD, "")
+                main.DtClassesStr.Rows(main.SelectedClass)(5) = main.StoredPath(SetFile)
+                main.DtCourses(main.cn).Rows(main.ln)(21) = main.StoredPath(SetFile)
                 main.DtClassesInt.Rows(main.SelectedClass)(84) = 0
             End If
             If CbUseNowPractice.Checked Then
-                main.DtClassesStr.Rows(main.SelectedClass)(7) = SetFile.Replace(main.CD, "")
-                main.DtCourses(main.cn).Rows(main.ln)(23) = SetFile.Replace(main.CD, "")
+                main.DtClassesStr.Rows(main.SelectedClass)(7) = main.StoredPath(SetFile)
+                main.DtCourses(main.cn).Rows(main.ln)(23) = main.StoredPath(SetFile)
             End If
             If cbUseNowFlash.Checked Or CbUseNowPractice.Checked Then main.ApplyLP()
         End If

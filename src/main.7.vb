@@ -469,8 +469,8 @@ Partial Public Class main
                 If li.Name.EndsWith(".qna") Or li.Name.EndsWith(".xml") Then
                     ' Removing CD stores paths under it as relative. Paths elsewhere stay
                     ' absolute.
-                    If DtClassesStr.Rows(SelectedClass)(5) <> OpenFileDialog1.FileName.Replace(CD, "") Then
-                        DtClassesStr.Rows(SelectedClass)(5) = OpenFileDialog1.FileName.Replace(CD, "")
+                    If DtClassesStr.Rows(SelectedClass)(5) <> StoredPath(OpenFileDialog1.FileName) Then
+                        DtClassesStr.Rows(SelectedClass)(5) = StoredPath(OpenFileDialog1.FileName)
                         ' A different file starts again at card 0.
                         DtClassesInt.Rows(SelectedClass)(84) = 0
                         ' Rows 0 to 7 that share this row's column 1 value receive the same file,

@@ -26,13 +26,13 @@ Partial Public Class main
                 ' Under Option Compare Text this test is case-insensitive. Re-picking the same
                 ' file keeps its settings, and a new file resets them to defaults: five questions,
                 ' sequential, not reversed, no previous, not all.
-                If DtClassesStr.Rows(SelectedClass)(7) <> openfile.FileName.Replace(CD, "") Then
+                If DtClassesStr.Rows(SelectedClass)(7) <> StoredPath(openfile.FileName) Then
                     groupNumber = 1
                     DtClassesInt.Rows(SelectedClass)(29) = 1
                     ' Removing CD leaves a path starting with "\", which ReadWarmups roots at CD
                     ' again. With CD "C:\Q", "C:\Q\courses\Math\w.qna" is stored as
                     ' "\courses\Math\w.qna". A file outside CD stays absolute.
-                    DtClassesStr.Rows(SelectedClass)(7) = openfile.FileName.Replace(CD, "")
+                    DtClassesStr.Rows(SelectedClass)(7) = StoredPath(openfile.FileName)
                     DtClassesInt.Rows(SelectedClass)(29) = 1
                     DtClassesInt.Rows(SelectedClass)(56) = 5
                     DtClassesInt.Rows(SelectedClass)(57) = 1

@@ -38,6 +38,15 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
+    ''' A set file as columns 5 and 7 and the lessons keep it: one in CD relative to CD with
+    ''' Windows' "\" (ReadCards and ReadWarmups put CD in front again), any other by its full path.
+    ''' </summary>
+    Public Function StoredPath(file As String) As String
+        If Not file.StartsWith(CD) Then Return file
+        Return file.Replace(CD, "").Replace("/", "\")
+    End Function
+
+    ''' <summary>
     ''' Writes lesson lessonNumber of course cn into output1Lesson as RTF without the outer braces;
     ''' the caller adds "{\rtf1\ansi" and "}".
     ''' </summary>

@@ -9,14 +9,6 @@ Public Class PlansTests
         Next
     End Sub
 
-    ''' <summary>Answers a file dialog with a full path (its file name box, then Save or Open).</summary>
-    Private Shared Function FileDialog(file As String) As Action(Of Form)
-        Return Sub(f)
-                   AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" Or b.Text.Replace("&", "") = "Open").PerformClick()
-               End Sub
-    End Function
-
     Private Shared ReadOnly PressOk As Action(Of Form) = Sub(m) TestApp.Press(m, "OK")
     Private Shared ReadOnly PressYes As Action(Of Form) = Sub(m) TestApp.Press(m, "Yes")
 
@@ -184,6 +176,19 @@ Public Class PlansTests
                         Assert.Equal({"Prophase", "Metaphase", "Anaphase"}, cards.Cast(Of String)())
                     End Sub)
         Assert.Empty(TestApp.Errors)
+    End Sub
+
+    <Fact>
+    Public Sub ASetSavedInTheDataFolderIsKeptRelativeToItAndReadAgainAfterARestart()
+        Dim folder = StartWithCourse()
+        Directory.CreateDirectory(Path.Combine(folder, "courses", "Biology"))
+        BuildSet(Path.Combine(folder, "courses", "Biology", "cells-quiz.xml"), True, False)
+        TestApp.Restart()
+        TestApp.Run(Sub()
+                        Assert.Equal("\courses\Biology\cells-quiz.xml", TestApp.M.DtClassesStr.Rows(0)(5))
+                        Dim cards = CType(GetType(GartaZo.main).GetField("cards1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(TestApp.M), ArrayList)
+                        Assert.Equal({"Anaphase", "Metaphase", "Prophase"}, cards.Cast(Of String)().OrderBy(Function(c) c))
+                    End Sub)
     End Sub
 
     <Fact>

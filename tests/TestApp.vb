@@ -177,6 +177,14 @@ Public Module TestApp
         Throw New ArgumentException("no button " & buttonText & " in " & f.Name)
     End Sub
 
+    ''' <summary>Answers a file dialog with a full path (its file name box, then Save or Open).</summary>
+    Public Function FileDialog(file As String) As Action(Of Form)
+        Return Sub(f)
+                   AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   AllControls(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" Or b.Text.Replace("&", "") = "Open").PerformClick()
+               End Sub
+    End Function
+
     ''' <summary>Whether a modal window seen so far (Dialogs) holds text.</summary>
     Public Function Said(text As String) As Boolean
         Return Dialogs.Any(Function(d) d.Contains(text))
