@@ -79,7 +79,7 @@ Public Class BgImagesColors
     End Sub
     Private Sub PicBackgroundImage()
         Dim FilePath As String
-        Dim PathBgFile As String = main.CD & "\Backgrounds"
+        Dim PathBgFile As String = Path.Combine(main.CD, "Backgrounds")
         Dim BgFileOpenDialog As New OpenFileDialog() With {
             .InitialDirectory = PathBgFile,
             .FileName = "",
@@ -90,12 +90,12 @@ Public Class BgImagesColors
         If BgFileOpenDialog.ShowDialog() = DialogResult.OK Then
             FilePath = BgFileOpenDialog.FileName
 
-            TxtBgFile.Text = FilePath.Replace(main.CD & "\Backgrounds\", "")
+            TxtBgFile.Text = FilePath.Replace(PathBgFile & Path.DirectorySeparatorChar, "")
             main.BackgroundImage = Image.FromFile(FilePath)
             ' Only the Backgrounds folder prefix is removed, so a file picked from that folder is
             ' stored by its name alone. Set this before unchecking CbColor, whose handler reloads
             ' the image from this stored name.
-            main.DtClassesStr.Rows(main.SelectedClass).Item(32) = FilePath.Replace(main.CD & "\Backgrounds\", "")
+            main.DtClassesStr.Rows(main.SelectedClass).Item(32) = FilePath.Replace(PathBgFile & Path.DirectorySeparatorChar, "")
             ' Item(86) is the mode flag: 0 means image, 1 means colour.
             main.DtClassesInt.Rows(main.SelectedClass).Item(86) = 0
             CbColor.Checked = False
@@ -151,7 +151,7 @@ Public Class BgImagesColors
                 main.BackgroundImage = Nothing
             Else
                 Try
-                    Dim fileName As String = main.CD & "\Backgrounds\" + main.DtClassesStr.Rows(main.SelectedClass).Item(32)
+                    Dim fileName As String = Path.Combine(main.CD, "Backgrounds") & Path.DirectorySeparatorChar & main.DtClassesStr.Rows(main.SelectedClass).Item(32)
                     If File.Exists(fileName) Then
                         main.BackgroundImage = Image.FromFile(fileName)
                     Else
@@ -182,7 +182,7 @@ Public Class BgImagesColors
         Else
             Try
                 ' If loading fails, main keeps its previous image.
-                main.BackgroundImage = Image.FromFile(main.CD & "\Backgrounds\" + main.DtClassesStr.Rows(main.SelectedClass).Item(32))
+                main.BackgroundImage = Image.FromFile(Path.Combine(main.CD, "Backgrounds") & Path.DirectorySeparatorChar & main.DtClassesStr.Rows(main.SelectedClass).Item(32))
             Catch ex As Exception
                 MsgBox("Background image not found" & Environment.NewLine &
                        "it must be in the backgrounds folder")

@@ -272,6 +272,26 @@ Public Class ViewsTests
     End Sub
 
     <Fact>
+    Public Sub BackgroundPictureFromTheBackgroundsFolderIsKeptByNameAndShownAfterARestart()
+        Dim folder = TestApp.StartMain()
+        Directory.CreateDirectory(Path.Combine(folder, "Backgrounds"))
+        Using pic As New Bitmap(30, 20)
+            pic.Save(Path.Combine(folder, "Backgrounds", "sky.png"), Imaging.ImageFormat.Png)
+        End Using
+        TestApp.Answer(Sub(f)
+                           Dim bg = CType(f, GartaZo.BgImagesColors)
+                           Click(bg.picBrowseBgPics)
+                           bg.BtnOk.PerformClick()
+                       End Sub)
+        TestApp.Answer(FileDialog(Path.Combine(folder, "Backgrounds", "sky.png")))
+        TestApp.Run(Sub() M().TmiBackgrounds.PerformClick())
+        Assert.Equal("sky.png", TestApp.Run(Function() M().DtClassesStr.Rows(0)(32)))
+        TestApp.Restart()
+        Assert.Equal(30, TestApp.Run(Function() M().BackgroundImage.Width))
+        Assert.False(Said("Background image not found"))
+    End Sub
+
+    <Fact>
     Public Sub AnEditMadeInPlaceShowsOnTheCard()
         Dim folder = TestApp.StartMain()
         Dim cards = QnaSet(folder, "animals.qna", "cat|gato", "dog|perro", "sun|sol")
