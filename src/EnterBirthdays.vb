@@ -100,6 +100,38 @@ Public Class EnterBirthdays
     End Sub
 
     ''' <summary>
+    ''' The birthday rule (the student profile uses it too): mm/dd, 99 for none. A date that breaks
+    ''' it is told to the user and gives True.
+    ''' </summary>
+    Public Shared Function WrongDate(slashed As String, name As String) As Boolean
+        Dim dotted As String = slashed.Replace("/", ".")
+        If IsNumeric(dotted) Then
+            ' Only the mm/dd shape gets through, e.g. "03/15" becomes "03.15"; "3/15"
+            ' fails the length check.
+            If dotted.Length = 5 And dotted(2) = "." Then
+                Dim month As String = dotted(0) & dotted(1)
+                Dim day As String = dotted(3) & dotted(4)
+                Dim monthInt As Int16 = Convert.ToInt16(month)
+                Dim dayInt As Int16 = Convert.ToInt16(day)
+                ' And binds tighter than Or, so a month of 99 passes with any two-digit
+                ' day, e.g. "99/45".
+                If monthInt < 13 And monthInt > 0 And dayInt < 32 And dayInt > 0 Or monthInt = 99 Then
+                Else
+                    MsgBox("Enter a valid date for " & name)
+                    Return True
+                End If
+            Else
+                MsgBox("Please use correct date format")
+                Return True
+            End If
+        Else
+            MsgBox("Please use correct date format")
+            Return True
+        End If
+        Return False
+    End Function
+
+    ''' <summary>
     ''' Two passes: every row is validated before any value is written, so one bad date leaves the
     ''' whole class unchanged and correctionNeeded set to "yes", which keeps Ok from closing the
     ''' form.
@@ -108,31 +140,7 @@ Public Class EnterBirthdays
         If main.DtClassesInt.Rows(main.SelectedClass).Item(11) > 0 Then
             correctionNeeded = "no"
             For r = 0 To dgvEnterBDays.Rows.Count - 1
-                Dim slashed As String = dgvEnterBDays.Rows(r).Cells(1).Value
-                Dim dotted As String = slashed.Replace("/", ".")
-                If IsNumeric(dotted) Then
-                    ' Only the mm/dd shape gets through, e.g. "03/15" becomes "03.15"; "3/15"
-                    ' fails the length check.
-                    If dotted.Length = 5 And dotted(2) = "." Then
-                        Dim month As String = dotted(0) & dotted(1)
-                        Dim day As String = dotted(3) & dotted(4)
-                        Dim monthInt As Int16 = Convert.ToInt16(month)
-                        Dim dayInt As Int16 = Convert.ToInt16(day)
-                        ' And binds tighter than Or, so a month of 99 passes with any two-digit
-                        ' day, e.g. "99/45".
-                        If monthInt < 13 And monthInt > 0 And dayInt < 32 And dayInt > 0 Or monthInt = 99 Then
-                        Else
-                            MsgBox("Enter a valid date for " & dgvEnterBDays.Rows(r).Cells(0).Value)
-                            correctionNeeded = "yes"
-                            Exit Sub
-                        End If
-                    Else
-                        MsgBox("Please use correct date format")
-                        correctionNeeded = "yes"
-                        Exit Sub
-                    End If
-                Else
-                    MsgBox("Please use correct date format")
+                If WrongDate(dgvEnterBDays.Rows(r).Cells(1).Value, dgvEnterBDays.Rows(r).Cells(0).Value) Then
                     correctionNeeded = "yes"
                     Exit Sub
                 End If

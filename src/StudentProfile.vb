@@ -388,10 +388,12 @@ Partial Public Class StudentProfile
     End Sub
 
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
-        SaveBoxes()
+        If Not EnterBirthdays.WrongDate(txtBDay.Text, txtName.Text) Then SaveBoxes()
     End Sub
 
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
+        ' a birthday that Enter Birthdays would refuse keeps the profile open
+        If EnterBirthdays.WrongDate(txtBDay.Text, txtName.Text) Then Exit Sub
         SaveBoxes()
         Me.Close()
     End Sub

@@ -181,6 +181,25 @@ Public Class SeatsTests
         Assert.True(after.Width > before.Width And after.Height > before.Height, before.ToString & " " & after.ToString)
     End Sub
 
+    <Fact>
+    Public Sub TheProfileRefusesABirthdayEnterBirthdaysWouldRefuseAndStaysOpen()
+        StartClass()
+        Dim stillOpen As Boolean
+        TestApp.Answer(Sub(f)
+                           Dim profile = CType(f, GartaZo.StudentProfile)
+                           profile.txtBDay.Text = "May 3"
+                           profile.btnOK.PerformClick()
+                           stillOpen = profile.Visible
+                           profile.txtBDay.Text = "05/03"
+                           profile.btnOK.PerformClick()
+                       End Sub)
+        OnSeat(0, Function(m) m.tmiProfile)
+        Assert.True(stillOpen)
+        Assert.True(Said("Please use correct date format"))
+        Assert.Equal("05.03", TestApp.Run(Function() TestApp.M.DtStudStr(0).Rows(0)(4)))
+        Assert.Empty(TestApp.Errors)
+    End Sub
+
     ' ---- the rules the jobs rest on ----
 
     <Fact>
