@@ -201,7 +201,7 @@ Partial Public Class main
             Exit Sub
         End If
         tmiAbsent.Checked = DtStudInt(SelectedClass).Rows(selectedSeat)(1) = 1
-        TmiTardy.Checked = DtStudInt(SelectedClass).Rows(selectedSeat)(14) = 1
+        TmiTardy.Checked = DtStudInt(SelectedClass).Rows(selectedSeat)(14) <> 0
         tmiAssigned.Checked = DtStudInt(SelectedClass).Rows(selectedSeat)(0) = 1
         tmiDoNotSitBy.Checked = DtStudInt(SelectedClass).Rows(selectedSeat)(2) < 40
         TmiDoNotSelectToday.Checked = DtStudInt(SelectedClass).Rows(selectedSeat)(26) = 1
@@ -246,7 +246,8 @@ Partial Public Class main
     ''' <summary>
     ''' A late arrival (no longer absent): the tardy mark (DtStudInt 14), the minutes late since the
     ''' bell (DtStudInt 18, today's label DtStudStr 13, the total in DtPoints 34), the attendance log,
-    ''' and the Tardy norm (DtPoints 33, rules row 23). A second click takes it back.
+    ''' and the Tardy norm (DtPoints 33, rules row 23). A second click takes it back; the mark 2 is a
+    ''' tardy whose norm Undo Last took back already.
     ''' </summary>
     Private Sub TmiTardy_Click(sender As Object, e As EventArgs) Handles TmiTardy.Click
         Dim ss As Integer = selectedSeat
@@ -261,6 +262,7 @@ Partial Public Class main
             DtAttendanceLogs(SelectedClass).Rows.Add(DtStudStr(SelectedClass).Rows(ss)(1), Format(Now, "MM/dd/yyyy hh:mm tt"), "Tardy")
             TrackRule(33)
         Else
+            Dim counted As Boolean = DtStudInt(SelectedClass).Rows(ss)(14) = 1
             DtStudInt(SelectedClass).Rows(ss)(14) = 0
             DtPoints(SelectedClass).Rows(ss)(34) -= DtStudInt(SelectedClass).Rows(ss)(18)
             DtStudInt(SelectedClass).Rows(ss)(18) = 0
@@ -269,7 +271,7 @@ Partial Public Class main
             ' the tardy norm is taken back as Undo Last does when it was the last thing tracked
             If DtStudInt(SelectedClass).Rows(ss)(27) = 33 Then
                 TmiUndoLast_Click(TmiUndoLast, EventArgs.Empty)
-            Else
+            ElseIf counted Then
                 DtPoints(SelectedClass).Rows(ss)(33) -= 1
             End If
         End If

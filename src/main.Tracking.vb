@@ -148,6 +148,7 @@ Partial Public Class main
         End If
         DtStudStr(SelectedClass).Rows(ss)(7) = StudstrItem7UndoRule
         DtStudInt(SelectedClass).Rows(ss)(27) = 0
+        If rule = 33 And DtStudInt(SelectedClass).Rows(ss)(14) = 1 Then DtStudInt(SelectedClass).Rows(ss)(14) = 2
         lblPart(ss).Text = DtPoints(SelectedClass).Rows(ss)(4)
         Change1Border(ss)
     End Sub
@@ -391,7 +392,7 @@ Partial Public Class main
         For ss As Integer = 0 To 39
             If DtStudStr(SelectedClass).Rows(ss)(1) <> "empty" Then
                 If DtStudInt(SelectedClass).Rows(ss)(1) = 1 Then absent &= "     " & DtStudStr(SelectedClass).Rows(ss)(1) & Environment.NewLine
-                If DtStudInt(SelectedClass).Rows(ss)(14) = 1 Then tardy &= "     " & DtStudStr(SelectedClass).Rows(ss)(1) & Environment.NewLine
+                If DtStudInt(SelectedClass).Rows(ss)(14) <> 0 Then tardy &= "     " & DtStudStr(SelectedClass).Rows(ss)(1) & Environment.NewLine
             End If
         Next
         PlaySoundEffect(18, 12)

@@ -94,6 +94,16 @@ Public Class TrackingTests
     End Sub
 
     <Fact>
+    Public Sub TardyUndoneThenUntickedIsCountedOffOnce()
+        StartClass()
+        OnSeat(0, Function(m) m.TmiTardy)
+        OnSeat(0, Function(m) m.TmiUndoLast)
+        OnSeat(0, Function(m) m.TmiTardy)
+        Assert.Equal(0, Points(0, 33))
+        Assert.Equal(0, TestApp.Run(Function() TestApp.M.DtStudInt(0).Rows(0)(14)))
+    End Sub
+
+    <Fact>
     Public Sub NormEditedInCoCreatedNormsIsKeptAfterRestart()
         TestApp.StartMain()
         TestApp.Answer(Sub(f)
