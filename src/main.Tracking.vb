@@ -164,7 +164,9 @@ Partial Public Class main
     ''' </summary>
     Private Sub SignOutIn()
         Dim ss As Integer = selectedSeat
-        Dim nowSeconds As Integer = Now.TimeOfDay.TotalSeconds
+        ' one moment for the times logged and the time out counted (the prompt below takes a while)
+        Dim signTime As Date = Now
+        Dim nowSeconds As Integer = Int(signTime.TimeOfDay.TotalSeconds)
         If DtPoints(SelectedClass).Rows(ss)(10) = 1 Then
             Dim outSeconds As Integer = nowSeconds - DtStudInt(SelectedClass).Rows(ss)(15)
             Dim logRow As Integer = DtStudInt(SelectedClass).Rows(ss)(24)
@@ -173,7 +175,7 @@ Partial Public Class main
             DtStudInt(SelectedClass).Rows(ss)(17) += outSeconds
             DtPoints(SelectedClass).Rows(ss)(23) += outSeconds
             DtPoints(SelectedClass).Rows(ss)(10) = 0
-            DtExitLogs(SelectedClass).Rows(logRow)(3) = Format(Now, "hh:mm:ss tt")
+            DtExitLogs(SelectedClass).Rows(logRow)(3) = Format(signTime, "hh:mm:ss tt")
             DtExitLogs(SelectedClass).Rows(logRow)(4) = MinutesSeconds(outSeconds)
             DtStudInt(SelectedClass).Rows(ss)(25) = logRow
             ExitUndo = 2
@@ -195,7 +197,7 @@ Partial Public Class main
             DtStudInt(SelectedClass).Rows(ss)(15) = nowSeconds
             PromptedInfo = ""
             If Val(DtConsequences.Rows(SelectedClass)(16)) = 1 Then PromptedInfo = InputBox("Additional information:", "Exit")
-            DtExitLogs(SelectedClass).Rows.Add(DtStudStr(SelectedClass).Rows(ss)(1), Format(Now, "MM/dd/yyyy"), Format(Now, "hh:mm:ss tt"), "", "", DtRules(SelectedClass).Rows(exitIcon)(0), PromptedInfo)
+            DtExitLogs(SelectedClass).Rows.Add(DtStudStr(SelectedClass).Rows(ss)(1), Format(signTime, "MM/dd/yyyy"), Format(signTime, "hh:mm:ss tt"), "", "", DtRules(SelectedClass).Rows(exitIcon)(0), PromptedInfo)
             DtStudInt(SelectedClass).Rows(ss)(24) = DtExitLogs(SelectedClass).Rows.Count - 1
             LogIncident(ss, DtRules(SelectedClass).Rows(exitIcon)(0))
             ExitUndo = 1

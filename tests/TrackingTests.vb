@@ -104,6 +104,23 @@ Public Class TrackingTests
     End Sub
 
     <Fact>
+    Public Sub AnExitPromptedForInfoLogsTheTimesItCounts()
+        StartClass()
+        TestApp.Run(Sub()
+                        TestApp.M.DtConsequences.Rows(0)(8) = 0
+                        TestApp.M.DtConsequences.Rows(0)(16) = 1
+                    End Sub)
+        ' the teacher takes two seconds to answer the prompt
+        TestApp.Answer(Sub(f) Threading.Thread.Sleep(2000))
+        OnSeat(1, Function(m) m.TmiExit)
+        TestApp.Wait(1100)
+        OnSeat(1, Function(m) m.TmiExit)
+        Dim log = TestApp.Run(Function() TestApp.M.DtExitLogs(0).Rows(0).ItemArray)
+        Dim logged = Date.Parse(CStr(log(3))) - Date.Parse(CStr(log(2)))
+        Assert.Equal(logged.ToString("mm\:ss"), log(4))
+    End Sub
+
+    <Fact>
     Public Sub NormEditedInCoCreatedNormsIsKeptAfterRestart()
         TestApp.StartMain()
         TestApp.Answer(Sub(f)
