@@ -564,12 +564,12 @@ Partial Public Class main
             CurrentDirection = -1
         End If
     End Sub
-    ' left larger, right smaller: the whiteboard line zooms, full-size cards keep their size in
-    ' column 14, the one-line cards until the line is laid out again
+    ' left larger, right smaller: the whiteboard (its line or full size) zooms, full-size cards keep
+    ' their size in column 14, the one-line cards until the line is laid out again
     Private Sub PicFont_MouseDown(sender As Object, e As MouseEventArgs) Handles PicFont.MouseDown
         Dim change As Integer = 2
         If e.Button = MouseButtons.Right Then change = -2
-        If fullFlash = "no" And FlashWhite = "white" Then
+        If fullFlash = "no" And (FlashWhite = "white" Or WhiteBoard = "yes") Then
             If rtbWhiteBoard.ZoomFactor + change / 10 > 0.2 Then rtbWhiteBoard.ZoomFactor += change / 10
             ZoomChangedWb = "yes"
         ElseIf fullFlash = "yes" Then
