@@ -791,8 +791,12 @@ Public Class SetBuilder
             main.DtCourses(main.cn).Rows(main.ln)(23) = main.StoredPath(SetFile)
             main.DtClassesInt.Rows(main.SelectedClass)(29) = 1
         End If
-        ' Called once after both checkbox updates, rather than once for each.
-        If cbUseNowFlash.Checked Or CbUseNowPractice.Checked Then main.ApplyLP()
+        ' Called once after both checkbox updates, rather than once for each. The lesson is saved, as
+        ' the Lesson Planner saves it, so that opening Set Builder again (which reads the file) keeps it.
+        If cbUseNowFlash.Checked Or CbUseNowPractice.Checked Then
+            main.ApplyLP()
+            main.SaveClass()
+        End If
     End Sub
     Private Sub SaveAs()
         Dim dialogueSaveFile As New SaveFileDialog With {
@@ -825,7 +829,10 @@ Public Class SetBuilder
                 main.DtClassesStr.Rows(main.SelectedClass)(7) = main.StoredPath(SetFile)
                 main.DtCourses(main.cn).Rows(main.ln)(23) = main.StoredPath(SetFile)
             End If
-            If cbUseNowFlash.Checked Or CbUseNowPractice.Checked Then main.ApplyLP()
+            If cbUseNowFlash.Checked Or CbUseNowPractice.Checked Then
+                main.ApplyLP()
+                main.SaveClass()
+            End If
         End If
     End Sub
 

@@ -192,6 +192,16 @@ Public Class PlansTests
     End Sub
 
     <Fact>
+    Public Sub TheLessonsFlashFileSetInSetBuilderStaysWhenSetBuilderOpensAgain()
+        StartWithCourse()
+        Dim setFile = Path.Combine(OtherFolder(), "phases.xml")
+        BuildSet(setFile, True, False)
+        TestApp.Answer(Sub(f) CType(f, GartaZo.SetBuilder).btnCancel.PerformClick())
+        TestApp.Run(Sub() TestApp.M.SetBuilderToolStripMenuItem1.PerformClick())
+        Assert.Equal(setFile, TestApp.Run(Function() TestApp.M.DtCourses(TestApp.M.cn).Rows(TestApp.M.ln)(21)))
+    End Sub
+
+    <Fact>
     Public Sub CreateSetFromCourseFileSavesTheCheckedQuestions()
         Dim folder = StartWithCourse()
         Dim files = OtherFolder()
