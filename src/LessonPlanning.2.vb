@@ -235,6 +235,9 @@ Partial Public Class LessonPlanning
         lesson(24) = RtbPracticeInstructions.Text
         If CbAutoCell.Checked Then lesson(49) = 1 Else lesson(49) = 0
         If CbAutoTalk.Checked Then lesson(50) = 1 Else lesson(50) = 0
+        ' a new lesson left empty is not written: LessonChecker would make the last lesson current
+        If NewLesson = "yes" Then LessonChecker()
+        selectedLesson = main.DtCourses(SelectedCourse).Rows.IndexOf(lesson)
         main.DtClassesInt.Rows(main.SelectedClass).Item(28) = selectedLesson
         main.ApplyLP()
         main.SaveClass()
