@@ -191,7 +191,8 @@ Public Class Adjustments
     Private Sub NudRatio_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NudRatio.ValueChanged
         If Loading = "no" Then
             main.DtClassesInt.Rows(main.SelectedClass).Item(40) = NudRatio.Value
-            main.DtClassesInt.Rows(main.SelectedClass).Item(5) = NudRatio.Value
+            ' Item 5 is the width at the original size (ResizePics scales it): the ratio of item 6.
+            main.DtClassesInt.Rows(main.SelectedClass).Item(5) = (NudRatio.Value / 100) * (main.DtClassesInt.Rows(main.SelectedClass).Item(6))
             ' Item 0 becomes the ratio percent of item 1; a ratio of 75 with item 1 at 200 gives
             ' 150.
             main.DtClassesInt.Rows(main.SelectedClass).Item(0) = (NudRatio.Value / 100) * (main.DtClassesInt.Rows(main.SelectedClass).Item(1))

@@ -200,6 +200,20 @@ Public Class SeatsTests
         Assert.Empty(TestApp.Errors)
     End Sub
 
+    <Fact>
+    Public Sub APictureRatioKeepsItsShapeWhenTheSeatsAreResized()
+        StartClass()
+        TestApp.Answer(Sub(f)
+                           Dim adjust = CType(f, GartaZo.Adjustments)
+                           adjust.NudRatio.Value = 60
+                           adjust.btnIncrease.PerformClick()
+                           adjust.btnOk.PerformClick()
+                       End Sub)
+        TestApp.Run(Sub() TestApp.M.tmiAdjustments.PerformClick())
+        Dim seat = TestApp.Run(Function() TestApp.M.GbSeats(0).Size)
+        Assert.InRange(seat.Width, CInt(seat.Height * 0.6) - 1, CInt(seat.Height * 0.6) + 1)
+    End Sub
+
     ' ---- the rules the jobs rest on ----
 
     <Fact>
