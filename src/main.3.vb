@@ -226,6 +226,8 @@ Partial Public Class main
         seats(ss).BackColor = Color.White
         GbSeats(ss).BackColor = Color.White
         GbSeats(ss).BackgroundImage = Nothing
+        ' the border as PictureSetter draws it; the out-of-room and absent overlays below take it away
+        seats(ss).Padding = New Padding(GbSeats(ss).Width * DtClassesInt.Rows(SelectedClass)(39))
         Sunlight(ss)
         If DtStudInt(SelectedClass).Rows(ss)(16) = 1 Then
             seats(ss).BackColor = Color.Blue
