@@ -91,6 +91,11 @@ Public Class PlansTests
         TestApp.Wait(300)
     End Sub
 
+    ''' <summary>The flash cards main read (cards1); use inside Run.</summary>
+    Private Shared Function Cards() As IEnumerable(Of String)
+        Return CType(GetType(GartaZo.main).GetField("cards1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(TestApp.M), ArrayList).Cast(Of String)()
+    End Function
+
     Private Shared Function Questions(setFile As String) As String()
         Dim ds As New GartaZo.DsQna
         ds.ReadXml(setFile)
@@ -172,8 +177,7 @@ Public Class PlansTests
         Assert.Equal({"Prophase", "Metaphase", "Anaphase"}, Questions(setFile))
         TestApp.Run(Sub()
                         Assert.Equal(setFile, TestApp.M.DtClassesStr.Rows(0)(5))
-                        Dim cards = CType(GetType(GartaZo.main).GetField("cards1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(TestApp.M), ArrayList)
-                        Assert.Equal({"Prophase", "Metaphase", "Anaphase"}, cards.Cast(Of String)())
+                        Assert.Equal({"Prophase", "Metaphase", "Anaphase"}, Cards())
                     End Sub)
         Assert.Empty(TestApp.Errors)
     End Sub
@@ -186,8 +190,7 @@ Public Class PlansTests
         TestApp.Restart()
         TestApp.Run(Sub()
                         Assert.Equal("\courses\Biology\cells-quiz.xml", TestApp.M.DtClassesStr.Rows(0)(5))
-                        Dim cards = CType(GetType(GartaZo.main).GetField("cards1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(TestApp.M), ArrayList)
-                        Assert.Equal({"Anaphase", "Metaphase", "Prophase"}, cards.Cast(Of String)().OrderBy(Function(c) c))
+                        Assert.Equal({"Anaphase", "Metaphase", "Prophase"}, Cards().OrderBy(Function(c) c))
                     End Sub)
     End Sub
 
