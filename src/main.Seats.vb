@@ -268,11 +268,16 @@ Partial Public Class main
             DtStudInt(SelectedClass).Rows(ss)(18) = 0
             DtStudStr(SelectedClass).Rows(ss)(13) = ""
             RemoveAttendance(ss, "Tardy")
-            ' the tardy norm is taken back as Undo Last does when it was the last thing tracked
+            ' the tardy norm is taken back as Undo Last does, also when something was tracked after it
             If DtStudInt(SelectedClass).Rows(ss)(27) = 33 Then
                 TmiUndoLast_Click(TmiUndoLast, EventArgs.Empty)
             ElseIf counted Then
+                Dim normPoints As Integer = Val(DtRules(SelectedClass).Rows(NormRow(33))(2))
                 DtPoints(SelectedClass).Rows(ss)(33) -= 1
+                DtPoints(SelectedClass).Rows(ss)(4) += normPoints
+                DtPoints(SelectedClass).Rows(ss)(25) -= normPoints
+                DtPoints(SelectedClass).Rows(ss)(27) -= 1
+                lblPart(ss).Text = DtPoints(SelectedClass).Rows(ss)(4)
             End If
         End If
         LocatePicElements(ss)

@@ -104,6 +104,20 @@ Public Class TrackingTests
     End Sub
 
     <Fact>
+    Public Sub TardyUntickedAfterAnotherNormIsTakenBackWhole()
+        StartClass()
+        TestApp.Run(Sub()
+                        TestApp.M.DtRules(0).Rows(TestApp.M.NormRow(33))(2) = 1
+                        TestApp.M.DtRules(0).Rows(TestApp.M.NormRow(17))(2) = 2
+                    End Sub)
+        OnSeat(0, Function(m) m.TmiTardy)
+        OnSeat(0, Function(m) m.TmiPrepared)
+        OnSeat(0, Function(m) m.TmiTardy)
+        Assert.Equal({0, -2, 2, 1}, {Points(0, 33), Points(0, 4), Points(0, 25), Points(0, 27)})
+        Assert.Equal("-2", TestApp.Run(Function() TestApp.M.lblPart(0).Text))
+    End Sub
+
+    <Fact>
     Public Sub AnExitPromptedForInfoLogsTheTimesItCounts()
         StartClass()
         TestApp.Run(Sub()
