@@ -110,7 +110,8 @@ Public Class PlansTests
                         Assert.Equal({"I can name the phases", "I can draw a cell"}, Items(TestApp.M.LbTargets))
                         Assert.Equal({"Quiz 10/12"}, Items(TestApp.M.lbCalendar))
                         Assert.Equal({"Warm-up (10 Min)", "Lab (25 Min)", "Exit ticket (5 Min)"}, Items(TestApp.M.LbActivities))
-                        Assert.Equal("10:00", TestApp.M.LblActTimer.Text)
+                        ' in class time the countdown runs, so it may have ticked already
+                        Assert.Matches("^(10:00|09:[0-5]\d)$", TestApp.M.LblActTimer.Text)
                     End Sub)
         Assert.Empty(TestApp.Errors)
     End Sub
