@@ -181,9 +181,9 @@ Public Class AttendanceLog
 
                     For c As Integer = 0 To main.DtAttendanceLogs(main.SelectedClass).Columns.Count - 1
                         If c = main.DtAttendanceLogs(main.SelectedClass).Columns.Count - 1 Then
-                            rowstring += main.DtAttendanceLogs(main.SelectedClass).Rows(i)(c)
+                            rowstring += CsvField(main.DtAttendanceLogs(main.SelectedClass).Rows(i)(c))
                         Else
-                            rowstring += main.DtAttendanceLogs(main.SelectedClass).Rows(i)(c) + ","
+                            rowstring += CsvField(main.DtAttendanceLogs(main.SelectedClass).Rows(i)(c)) + ","
                         End If
                     Next
 
@@ -198,6 +198,14 @@ Public Class AttendanceLog
         End If
 
     End Sub
+
+    Private Function CsvField(value As Object) As String
+        Dim s As String = If(IsDBNull(value), "", CStr(value))
+        If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & s.Replace("""", """""") & """"
+        End If
+        Return s
+    End Function
 
     Sub SaveMyFile()
 
