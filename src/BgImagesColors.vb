@@ -123,8 +123,11 @@ Public Class BgImagesColors
             Return
         End If
         Dim b As Brush = New SolidBrush(Color.FromName(CmbWebColor.Items(e.Index)))
-        e.Graphics.DrawRectangle(New Pen(Brushes.Black), e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
+        Using p As New Pen(Brushes.Black)
+            e.Graphics.DrawRectangle(p, e.Bounds.Left + 2, e.Bounds.Top + 2, 30, e.Bounds.Height - 5)
+        End Using
         e.Graphics.FillRectangle(b, e.Bounds.Left + 3, e.Bounds.Top + 3, 29, e.Bounds.Height - 6)
+        b.Dispose()
         e.Graphics.DrawString(CmbWebColor.Items(e.Index), CmbWebColor.Font, Brushes.Black, 35, e.Bounds.Top + 2)
     End Sub
 
@@ -159,9 +162,9 @@ Public Class BgImagesColors
                         MsgBox("Background image not found" & Environment.NewLine &
                        "it must be in the backgrounds folder")
                     End If
-                    main.BackgroundImage = Image.FromFile(fileName)
 
                 Catch ex As Exception
+                    MsgBox("Background image could not be loaded" & Environment.NewLine & ex.Message)
                 End Try
             End If
         End If
