@@ -127,7 +127,7 @@ Partial Public Class ClassRules
         NudMinutes.Location = New Point(LblDoNotLeave.Location.X + LblDoNotLeave.Width + pad, pad + (LblDoNotLeave.Height - NudMinutes.Height) / 2)
         CbPrompt.Font = New Font("Microsoft Sans Serif", halfSize, FontStyle.Regular)
         CbPrompt.Location = New Point(pad, PicExitRestrictions.Height + pad * 2)
-        PanExitRestrictions.Size = New Size(PanOther.Width, PicExitRestrictions.Height + CbPrompt.Height + pad)
+        PanExitRestrictions.Size = New Size(PanOther.Width, PicExitRestrictions.Height + CbPrompt.Height + pad * 2)
         PicSelected.Size = New Size(PanExit.Width - pad, PicExitRed.Height * 3)
         ' PicSelected sits to the right of the icon rows, level with PanExit.
         PicSelected.Location = New Point(PanExit.Width, PanExit.Location.Y)
