@@ -32,7 +32,7 @@ Public Class DeductConfirm
         LblExplain.Font = New Font("Microsoft Sans Serif", msize3, FontStyle.Regular)
 
         BtnYes.Font = New Font("Microsoft Sans Serif", msize2, FontStyle.Bold)
-        BtnYes.Location = New Point(LblExplain.Location.X + 10, PicCalendar.Location.Y + PicCalendar.Height - BtnYes.Height)
+        BtnYes.Location = New Point(LblExplain.Location.X + 10, PicCalendar.Location.Y + PicCalendar.Height - (msize2) * 3)
         BtnYes.Size = New Size((msize2) * 4, (msize2) * 3)
 
         BtnNo.Font = New Font("Microsoft Sans Serif", msize2, FontStyle.Bold)
@@ -59,7 +59,7 @@ Public Class DeductConfirm
                     main.DtClassesInt.Rows(j).Item(90) += 1
                 Else
                     main.DtClassesInt.Rows(j).Item(55) = 0
-                    main.DtClassesInt.Rows(main.SelectedClass).Item(90) += 1
+                    main.DtClassesInt.Rows(j).Item(90) += 1
                 End If
             Next
 
