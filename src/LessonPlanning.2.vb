@@ -34,6 +34,10 @@ Partial Public Class LessonPlanning
     Private Sub LessonPlanning_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' LessonChecker runs first, so the saved-lesson bounds check in LpLoad sees the table with
         ' empty rows already removed.
+        SelectedCourse = main.DtClassesInt.Rows(main.SelectedClass)(37)
+        If SelectedCourse > 8 Then
+            SelectedCourse = 8
+        End If
         LessonChecker()
         LpLoad()
         RelativeSizing()
