@@ -17,6 +17,7 @@ Partial Public Class main
         Else
             i = q - 1
         End If
+        If i < 0 Then i = 0
         ' In "normal" order cards1 goes to RtfFlash1 and cards2 to RtfFlash2; otherwise they trade
         ' places. Only boxes that already hold text are rewritten, so a hidden back stays hidden.
         ' Example: cards3(i) "3" and cards1(i) "cat" give "3) cat".
