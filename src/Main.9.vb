@@ -31,7 +31,7 @@ Partial Public Class main
             btnPrevWU.Enabled = True
         End If
 
-        If AddNofQ > warmups1.Count Then
+        If AddNofQ + NumberOfQuestions >= warmups1.Count Then
             btnNextWU.Enabled = False
         Else
             btnNextWU.Enabled = True
@@ -50,7 +50,7 @@ Partial Public Class main
             btnPrevWU.Enabled = True
         End If
 
-        If MCAddNofQ > warmups1.Count Then
+        If MCAddNofQ + NumberOfQuestions >= warmups1.Count Then
             btnNextWU.Enabled = False
         Else
             btnNextWU.Enabled = True
@@ -204,7 +204,7 @@ Partial Public Class main
             picWuStudentsx(x).Visible = True
             picWuStudentsx(x).Size = New Size(picSelectW, wuPicH / 2)
             picWuStudentsx(x).Location = New Point(PicEditWs(x).Location.X, txtAnswers(x).Location.Y)
-            If x > warmups1.Count - 1 Then
+            If (MultipleChoice = "yes" And MCAddNofQ + NumberOfQuestions >= warmups1.Count) Or (MultipleChoice <> "yes" And AddNofQ + NumberOfQuestions >= warmups1.Count) Then
                 btnNextWU.Enabled = False
             Else
                 btnNextWU.Enabled = True
@@ -384,6 +384,8 @@ Partial Public Class main
             PicEditWs(x).Visible = False
         Next
         RtbT1.Visible = False
+        Btn5050.Visible = False
+        PicEditInstructions.Visible = False
         btnPrevWU.Visible = False
         btnRevWu.Visible = False
         btnNextWU.Visible = False
@@ -439,8 +441,11 @@ Partial Public Class main
         Next
         ' There are two answer slots per question. Left slots are whichWU and right slots are
         ' whichWU + 5. A slot that is not 40 holds a seat already picked.
-        For x = 0 To ((DtClassesInt.Rows(SelectedClass).Item(56) * 2) - 1)
+        For x = 0 To NumberOfQuestions - 1
             If wuPrevSS(x) <> 40 Then
+                TotalSelected += 1
+            End If
+            If wuPrevSS(x + 5) <> 40 Then
                 TotalSelected += 1
             End If
         Next
