@@ -183,7 +183,7 @@ Partial Class RenameLayouts
         Me.btnOK.Margin = New System.Windows.Forms.Padding(2)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(133, 74)
-        Me.btnOK.TabIndex = 7
+        Me.btnOK.TabIndex = 9
         Me.btnOK.Text = "OK"
         Me.btnOK.UseVisualStyleBackColor = True
         '
@@ -194,7 +194,7 @@ Partial Class RenameLayouts
         Me.btnCancel.Margin = New System.Windows.Forms.Padding(2)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(158, 74)
-        Me.btnCancel.TabIndex = 8
+        Me.btnCancel.TabIndex = 10
         Me.btnCancel.Text = "Cancel"
         Me.btnCancel.UseVisualStyleBackColor = True
         '
@@ -227,7 +227,7 @@ Partial Class RenameLayouts
         Me.txtG.Margin = New System.Windows.Forms.Padding(2)
         Me.txtG.Name = "txtG"
         Me.txtG.Size = New System.Drawing.Size(188, 45)
-        Me.txtG.TabIndex = 5
+        Me.txtG.TabIndex = 7
         '
         'txtH
         '
@@ -236,7 +236,7 @@ Partial Class RenameLayouts
         Me.txtH.Margin = New System.Windows.Forms.Padding(2)
         Me.txtH.Name = "txtH"
         Me.txtH.Size = New System.Drawing.Size(188, 45)
-        Me.txtH.TabIndex = 6
+        Me.txtH.TabIndex = 8
         '
         'RenameLayouts
         '
