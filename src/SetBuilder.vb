@@ -129,7 +129,7 @@ Public Class SetBuilder
         BtnCourseFile.Location = New System.Drawing.Point(picBrowseSet.Location.X + picBrowseSet.Width - BtnCourseFile.Width, lblImport.Location.Y)
         PanSet.Size = New Size(picBrowseSet.Location.X + picBrowseSet.Width + marg, PanDifficulty.Height)
 
-        Dim FormWidth As Integer = PanDifficulty.Location.X + PanDifficulty.Width
+        Dim FormWidth As Integer = PanSet.Location.X + PanSet.Width
         ' The form is at least 90% of main.formw wide.
         If (main.formw * 0.9) > FormWidth Then
             FormWidth = main.formw * 0.9
@@ -279,8 +279,8 @@ Public Class SetBuilder
                     If strAnswer.Length > 5 Then
                         ' Unlike the question scan, ">" is looked for in the same pass, so it only
                         ' counts once a "<htt" has been seen earlier in this pass.
-                        For y = 0 To strAnswer.Length - 4
-                            If strAnswer(y) = "<" And strAnswer(y + 1) = "h" And strAnswer(y + 2) = "t" And strAnswer(y + 3) = "t" Then Start = y
+                        For y = 0 To strAnswer.Length - 1
+                            If y <= strAnswer.Length - 4 AndAlso (strAnswer(y) = "<" And strAnswer(y + 1) = "h" And strAnswer(y + 2) = "t" And strAnswer(y + 3) = "t") Then Start = y
                             If Start <> -1 And strAnswer(y) = ">" Then Stop1 = y
                         Next
                         If Start >= 0 And Stop1 > 0 Then
@@ -353,8 +353,8 @@ Public Class SetBuilder
         For i As Integer = 0 To dgvImport.Rows.Count - 2                                                ' Loops for each row in the column of dgvImport,
             If dgvImport.Rows(i).Visible Then                                                           ' if row is visible,
                 Dim a As String = dgvImport.Rows(i).Cells(0).Value.ToString
-                Dim b As String = dgvImport.Rows(i).Cells(0).Value.ToString
-                If String.IsNullOrEmpty(a) Or String.IsNullOrEmpty(a) Then
+                Dim b As String = Convert.ToString(dgvImport.Rows(i).Cells(1).Value)
+                If String.IsNullOrEmpty(a) Or String.IsNullOrEmpty(b) Then
                 Else
                     If cmbCustom.Items.Contains(dgvImport.Rows(i).Cells(2).Value) And cmbUnit.SelectedItem = dgvImport.Rows(i).Cells(0).Value Then
                         ' if Custom is already in Unit
@@ -387,27 +387,25 @@ Public Class SetBuilder
         ' A grid row is a duplicate when columns 0-5 all match one course row. The sequence number
         ' is not compared.
         For i As Integer = 0 To dgvImport.Rows.Count - 2
+            ' These checks run once per grid row. The row is still added either way.
+            If String.IsNullOrEmpty(dgvImport.Rows(i).Cells(4).Value) Then
+                MsgBox("Row " & i & " question is null or empty")
+            End If
+            If String.IsNullOrEmpty(dgvImport.Rows(i).Cells(5).Value) Then
+                MsgBox("Row " & i & " answer is null or empty")
+            End If
             For j As Integer = 0 To main.DtQnACourse.Rows.Count - 1
-                ' These checks sit inside the course-row loop. Each message appears once per
-                ' course row, and not at all when the course table is empty. The row is still
-                ' added either way.
-                If String.IsNullOrEmpty(dgvImport.Rows(i).Cells(4).Value) Then
-                    MsgBox("Row " & i & " question is null or empty")
-                End If
-                If String.IsNullOrEmpty(dgvImport.Rows(i).Cells(5).Value) Then
-                    MsgBox("Row " & i & " answer is null or empty")
-                End If
 
-                ' A comparison that throws, for example on an empty cell, is swallowed and that
-                ' pair is treated as not matching.
+                ' A comparison that throws is swallowed and that pair is treated as not
+                ' matching.
                 Try
                     If main.DtQnACourse.Rows(j)(4) = dgvImport.Rows(i).Cells(4).Value Then
                         'this checks if a similar question is already present in CourseFile.
                         If main.DtQnACourse.Rows(j)(5) = dgvImport.Rows(i).Cells(5).Value Then
-                            If main.DtQnACourse.Rows(j)(0).ToString = dgvImport.Rows(i).Cells(0).Value.ToString And
+                            If main.DtQnACourse.Rows(j)(0).ToString = Convert.ToString(dgvImport.Rows(i).Cells(0).Value) And
                             main.DtQnACourse.Rows(j)(1).ToString = dgvImport.Rows(i).Cells(1).Value And
                             main.DtQnACourse.Rows(j)(2).ToString = dgvImport.Rows(i).Cells(2).Value And
-                            main.DtQnACourse.Rows(j)(3).ToString = dgvImport.Rows(i).Cells(3).Value.ToString Then
+                            main.DtQnACourse.Rows(j)(3).ToString = Convert.ToString(dgvImport.Rows(i).Cells(3).Value) Then
                                 present = "yes"
                                 ' counter counts matching course rows, so a grid row matching two
                                 ' course rows adds 2.
@@ -532,8 +530,8 @@ Public Class SetBuilder
                                            main.DtQnA.Rows(i)(3), main.DtQnA.Rows(i)(4), main.DtQnA.Rows(i)(5),
                                            main.DtQnA.Rows(i)(6))
                     Next
-                    ' One less than the rows read, e.g. 10 rows give 9.
-                    addedRows = main.DtQnA.Rows.Count - 1
+                    ' The number of rows read, e.g. 10 rows give 10.
+                    addedRows = main.DtQnA.Rows.Count
                 End If
             Catch ex As Exception
             End Try
@@ -560,11 +558,11 @@ Public Class SetBuilder
                     ' first character (carriage return) is used. Every line after the first
                     ' therefore still starts with a line feed.
                     Dim a() = MyFileAsString.Split(Environment.NewLine)   ' read file to array
-                    ' The last Split element is whatever follows the final line break, and it is
-                    ' not read. A file ending in a line break has all its lines read; one without
-                    ' a final break loses its last line. An empty file gives -1, so nothing is
-                    ' read.
+                    ' The last Split element is whatever follows the final line break. It is
+                    ' read only when it holds more than the line feed, so a file without a final
+                    ' break keeps its last line. An empty file gives -1, so nothing is read.
                     UpperBound = UBound(a) - 1                            ' count lines of the array
+                    If a(UBound(a)).Trim(Chr(10)).Length > 0 Then UpperBound = UBound(a)
                     ' For a file of N lines ending in a line break this is N-1. An empty file
                     ' gives -1, which the caller's "> 0" test ignores.
                     addedRows = UpperBound
@@ -643,7 +641,7 @@ Public Class SetBuilder
     ''' </summary>
     Private Sub Mover(y As Integer)
         Dim store() As String = {"", "", "", "", "", "", "", ""}
-        Dim reselect As Integer = 0 ' The Checked row left in the boxes
+        Dim reselect As Integer = -1 ' The Checked row left in the boxes
         If y = -1 Then   'go up
             ' Upward moves scan top-down and downward moves scan bottom-up. This lets a block of
             ' adjacent checked rows move together without swapping back over each other.
@@ -698,8 +696,8 @@ Public Class SetBuilder
         Else
 
         End If
-        ' reselect starts at 0, so if no row was checked this ticks row 0.
-        dgvImport.Rows(reselect).Cells(7).Value = True
+        ' reselect stays -1 if no row was checked, so no row is ticked.
+        If reselect >= 0 Then dgvImport.Rows(reselect).Cells(7).Value = True
     End Sub
     Private Sub Renumber()
         ' Numbers data rows from 1.
@@ -754,7 +752,7 @@ Public Class SetBuilder
             If File.Exists(s) Then ' Check if SetFile exists 
                 ' Only s changes. SetFile keeps the .qna name, and the comparisons below use
                 ' SetFile.
-                If s.EndsWith("qna") Then s = s.Replace("qna", "xml")
+                If s.EndsWith("qna") Then s = s.Substring(0, s.Length - 3) & "xml"
                 Dim f1 As String = s.Replace(main.CD, "")
                 Select Case MsgBox("Do you want to replace " & f1 & "?", MsgBoxStyle.YesNo, "")
                     Case MsgBoxResult.Yes
@@ -858,14 +856,13 @@ Public Class SetBuilder
         main.DtQnA.Clear()
         For i As Integer = 0 To dgvImport.Rows.Count - 2
             CheckNull(i)
-            ' A row with any unset cell is skipped entirely. Rows typed into the new-entry row
-            ' often have some cells left as Nothing. A row is also skipped when both its question
-            ' and answer are empty.
-            If NullCells > 0 Or NoQnA = 2 Then
+            ' A row is skipped when both its question and answer are empty. Rows typed into the
+            ' new-entry row often have some cells left as Nothing; they are kept.
+            If NoQnA = 2 Then
                 Continue For
             End If
-            ' These defaults only reach cells holding "", since rows with Nothing cells were
-            ' skipped above. They are written back into the grid as well as into DtQnA.
+            ' These defaults reach cells holding "" or Nothing, since Nothing = "" is True here.
+            ' They are written back into the grid as well as into DtQnA.
             If dgvImport.Rows(i).Cells(0).Value = "" Then dgvImport.Rows(i).Cells(0).Value = "unit"
             If dgvImport.Rows(i).Cells(1).Value = "" Then dgvImport.Rows(i).Cells(1).Value = "lesson"
             If dgvImport.Rows(i).Cells(2).Value = "" Then dgvImport.Rows(i).Cells(2).Value = "custom"
