@@ -221,7 +221,7 @@ Partial Public Class StudentProfile
         PanOther.Location = New Point(0, PanPic.Height + PanPic.Location.Y)
         PicOther.Location = New Point(Set1, Set1)
 
-        NudOther.Location = New Point(PicOther.Location.X + PicOther.Width + Set1 * 2, NudOther.Location.Y + (NudOther.Height / 2) - (NudOther.Height / 2))
+        NudOther.Location = New Point(PicOther.Location.X + PicOther.Width + Set1 * 2, PicOther.Location.Y + (PicOther.Height / 2) - (NudOther.Height / 2))
 
         ' Boxes needs at least five entries. The width leaves room for the left gap, the custom
         ' number box and two more gaps inside PanPic's width.
