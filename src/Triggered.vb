@@ -8,11 +8,13 @@ Public Class Triggered
     ''' consequence.
     ''' </summary>
     Private box As Integer
+    Private RandomInterval As Integer
 
     Sub New()
 
         ' This call is required by the designer.
         InitializeComponent()
+        RandomInterval = TmrRandom.Interval
 
         ' Array order must match the column order read in Load and the indexes passed to
         ' SelectConsequence.
@@ -95,6 +97,7 @@ Public Class Triggered
 
     Private Sub BtnRandom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRandom.Click
 
+        TmrRandom.Interval = RandomInterval
         TmrRandom.Start()
 
     End Sub
