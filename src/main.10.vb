@@ -442,8 +442,8 @@ Partial Public Class main
             PlaySoundEffect(29, 18)
         Else
             My.Computer.Audio.Stop()
+            HappyBirthdaySong = "no"
         End If
-        HappyBirthdaySong = "no"
     End Sub
     Private Sub PicExit_MouseDown(sender As Object, e As MouseEventArgs) Handles PicExit.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -634,7 +634,6 @@ Partial Public Class main
             If musicStarted = "no" Then PlaySoundEffect(4, 3)
         End If
         If e.Button = MouseButtons.Left Then
-            PlaySoundEffect(4, 3)
             TimerSetup.ShowDialog()
         End If
         If e.Button = MouseButtons.Right Then
