@@ -140,6 +140,8 @@ Partial Public Class main
         musicStarted = "no"
         btnLeftPoints.Text = CInt(0)
         leftPoints = 0
+        btnRightPoints.Text = CInt(0)
+        rightPoints = 0
         ffmulti = "yes"
         Challenge = "yes"
         ' The same range rule applies here: 5 must lie within nudChallenge's Minimum and Maximum.
