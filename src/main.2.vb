@@ -123,11 +123,11 @@ Partial Public Class main
     Private Sub Remove()
         ' The timer is stopped while the list is edited. Birthdays restarts it if at least two
         ' birthdays remain.
-        tmrBdays.Stop()
         If lbBdays.SelectedIndex = -1 Then
             MsgBox("Please select the student first")
             Return
         End If
+        tmrBdays.Stop()
         Dim BdayStudent As Integer
         BdayStudent = lbBdays.SelectedIndex
         Dim SelectedSeatBdays As Integer
@@ -247,7 +247,7 @@ Partial Public Class main
                     ' Six months on from the end of August or October can give days that do not
                     ' exist, so they are clamped to the last real day, e.g. 8.30 becomes 2.30,
                     ' then 2.28.
-                    If bDayArray(c, 0) = "2.29" Or bDayArray(c, 0) = "2.30" Or bDayArray(c, 0) = "2.31" Then
+                    If bDayArray(c, 0) = "2.29" Or bDayArray(c, 0) = "2.3" Or bDayArray(c, 0) = "2.30" Or bDayArray(c, 0) = "2.31" Then
                         bDayArray(c, 0) = "2.28"
                     End If
                     If bDayArray(c, 0) = "4.31" Then
@@ -284,9 +284,9 @@ Partial Public Class main
             changed = "no"
             For p = 0 To 38 'bubble sort & column shift
 
-                ' This compares the date strings. All five columns move together, so column 4
+                ' This compares the dates as numbers. All five columns move together, so column 4
                 ' still holds each student's original seat.
-                If bDayArray(p, 0) > bDayArray(p + 1, 0) Then
+                If CDbl(bDayArray(p, 0)) > CDbl(bDayArray(p + 1, 0)) Then
                     tempA = bDayArray(p, 0)
                     tempB = bDayArray(p, 1)
                     tempC = bDayArray(p, 2)
@@ -544,10 +544,23 @@ Partial Public Class main
                 Return
             Else
                 For col = 0 To DtStudStr(SelectedClass).Columns.Count - 1
-                    ' Only DtStudStr columns move. The freed seat gets the StartingStudStr
-                    ' defaults, and the DtStudInt rows stay at their indexes.
+                    ' DtStudStr columns move. The freed seat gets the StartingStudStr
+                    ' defaults, and the two seats' DtStudInt and DtPoints rows swap below.
                     DtStudStr(SelectedClass).Rows(lastSeat).Item(col) = DtStudStr(SelectedClass).Rows(highestSeat).Item(col)
                     DtStudStr(SelectedClass).Rows(highestSeat).Item(col) = StartingStudStr(col)
+                Next
+                For col = 0 To DtStudInt(SelectedClass).Columns.Count - 1
+                    ' Columns 4 to 7 place and size the desk itself, so they stay with the seat.
+                    If col < 4 Or col > 7 Then
+                        Dim tmpInt As Object = DtStudInt(SelectedClass).Rows(lastSeat).Item(col)
+                        DtStudInt(SelectedClass).Rows(lastSeat).Item(col) = DtStudInt(SelectedClass).Rows(highestSeat).Item(col)
+                        DtStudInt(SelectedClass).Rows(highestSeat).Item(col) = tmpInt
+                    End If
+                Next
+                For col = 0 To DtPoints(SelectedClass).Columns.Count - 1
+                    Dim tmpPoints As Object = DtPoints(SelectedClass).Rows(lastSeat).Item(col)
+                    DtPoints(SelectedClass).Rows(lastSeat).Item(col) = DtPoints(SelectedClass).Rows(highestSeat).Item(col)
+                    DtPoints(SelectedClass).Rows(highestSeat).Item(col) = tmpPoints
                 Next
                 ' Each call moves one student. Example: with 5 desks and students at 0, 1, 3 and
                 ' 6, the student at 6 moves to 5 and then to 4, leaving the gap at 2.
