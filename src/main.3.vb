@@ -39,6 +39,7 @@ Partial Public Class main
         Else
             LblLate(x).Visible = False
         End If
+        LblExit(x).Visible = False
         If DtStudInt(SelectedClass).Rows(x)(17) > 0 Then
             If DtClassesStr.Rows(SelectedClass)(36) = "yes" Then
                 ' An exit count above zero can show the late label from its text column 13 even
@@ -137,6 +138,7 @@ Partial Public Class main
                 ' A path that starts with a slash is treated as relative to CD.
                 Path = CD & Path
             End If
+            ReleaseSeatImages(x)
             If My.Computer.FileSystem.FileExists(Path) Then
                 seats(x).Image = System.Drawing.Image.FromFile(Path)
             Else
@@ -197,7 +199,7 @@ Partial Public Class main
                     End If
                 End If
             Catch ex As Exception
-                MsgBox("Oops, something went wrong--Sunlight" + DtStudInt(SelectedClass).Rows(ss)(1))
+                MsgBox("Oops, something went wrong--Sunlight" & DtStudInt(SelectedClass).Rows(ss)(1))
             End Try
         End If
         If DtPoints(SelectedClass).Rows(ss)(26) = 0 Then
@@ -217,6 +219,7 @@ Partial Public Class main
         If SeatImage.StartsWith("\") Or SeatImage.StartsWith("/") Then
             SeatImage = CD & SeatImage
         End If
+        ReleaseSeatImages(ss)
         If My.Computer.FileSystem.FileExists(SeatImage) Then
             seats(ss).Image = System.Drawing.Image.FromFile(SeatImage)
         Else
@@ -305,6 +308,14 @@ Partial Public Class main
         End If
         seats(ss).Location = New Point(0, 0)
         seats(ss).Size = New Size(GbSeats(ss).Width, GbSeats(ss).Height)
+    End Sub
+    Private Sub ReleaseSeatImages(ByVal x As Integer)
+        Dim oldImage As System.Drawing.Image = seats(x).Image
+        Dim oldBackground As System.Drawing.Image = seats(x).BackgroundImage
+        seats(x).Image = Nothing
+        seats(x).BackgroundImage = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
+        If oldBackground IsNot Nothing AndAlso oldBackground IsNot oldImage Then oldBackground.Dispose()
     End Sub
     Private Sub ChangeBorders()
 
