@@ -39,10 +39,13 @@ Partial Public Class main
         LbTargets.Visible = True
 
         Dim StrTargets As String
-        ' Column 28 is read here before the range check further down, so it must already be a
-        ' valid row index of the selected course table.
+        ' Column 28 is read here before the range check further down, so an out-of-range lesson
+        ' falls back to row 0 here as well.
         selectedLesson = DtClassesInt.Rows(SelectedClass)(28)
         SelectedCourse = DtClassesInt.Rows(SelectedClass)(37)
+        If selectedLesson > DtCourses(SelectedCourse).Rows.Count - 1 Then
+            selectedLesson = 0
+        End If
         StrTargets = DtCourses(SelectedCourse).Rows(selectedLesson)(2)
         LbTargets.Items.Clear()
         lblTestWidth.Text = StrTargets
@@ -522,7 +525,7 @@ Partial Public Class main
                 lbBdays.TopIndex = DtClassesInt.Rows(SelectedClass)(80)
                 ' Selects the second-to-last visible row. Example: height 400 and item height 20
                 ' give 20 rows, so TopIndex + 18.
-                lbBdays.SelectedIndex = lbBdays.TopIndex + Math.Ceiling(lbBdays.Height / lbBdays.ItemHeight) - 2
+                lbBdays.SelectedIndex = Math.Min(lbBdays.TopIndex + Math.Ceiling(lbBdays.Height / lbBdays.ItemHeight) - 2, lbBdays.Items.Count - 1)
             End If
         End If
     End Sub
