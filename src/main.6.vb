@@ -216,10 +216,10 @@ Partial Public Class main
     Private Sub Main_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         'This is an incomplete system flow to make sure students are put away
         If MainLoad = "yes" Then
+            ClassClosedStudentsOut = "no"
             For z = 0 To 39
                 If DtPoints(SelectedClass).Rows(z)(10) = 1 Then ClassClosedStudentsOut = "yes"
             Next
-            ClassClosedStudentsOut = "no"
             If whiteboardloaded = "yes" Then SaveWhiteBoard()
             SaveClass()
         End If
@@ -366,6 +366,7 @@ Partial Public Class main
             Else
                 RandomLayout()
             End If
+            Exit Sub
         End If
 
         layoutOK = "yes"    'Makes sure the students did not move back into their original positions
@@ -388,7 +389,13 @@ Partial Public Class main
                             ' combined with a vertical gap under column 1 forces another shuffle.
                             If Math.Abs(x1 - x2) < DtClassesInt.Rows(SelectedClass)(0) * 4 _
                                 And Math.Abs(y1 - y2) < DtClassesInt.Rows(SelectedClass)(1) Then
-                                RandomLayout()
+                                LoopCount += 1
+                                If LoopCount > 50 Then
+                                    MsgBox("Too Many Seat Restrictions")
+                                Else
+                                    RandomLayout()
+                                End If
+                                Exit Sub
                             End If
                         End If
                     End If
@@ -401,7 +408,12 @@ Partial Public Class main
             movetime = 0
             TmrMoveSeats.Start()
         Else
-            RandomLayout()
+            LoopCount += 1
+            If LoopCount > 50 Then
+                MsgBox("Too Many Seat Restrictions")
+            Else
+                RandomLayout()
+            End If
         End If
     End Sub
 
