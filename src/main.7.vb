@@ -303,7 +303,7 @@ Partial Public Class main
         If s.EndsWith(".qna") Then
             If My.Computer.FileSystem.FileExists(s) Then
                 Try
-                    Dim f As StreamReader = File.OpenText(s)
+                    Using f As StreamReader = File.OpenText(s)
                     ' Passing a String where Split expects a Char uses only its first character,
                     ' the carriage return. So every line after the first still begins with the
                     ' line feed, which the loop below strips.
@@ -311,9 +311,10 @@ Partial Public Class main
                     If lines(0) = "" Then
                         MsgBox("The selected qna file contains no data.")
                     Else
-                        ' UBound - 1 drops the last element. That element is empty when the file
-                        ' ends with a newline.
+                        ' UBound - 1 drops the last element, which is empty when the file ends with
+                        ' a newline. A last line without one is kept.
                         count = UBound(lines) - 1
+                        If lines(UBound(lines)).Trim().Length > 0 Then count = UBound(lines)
                         Dim tf() As String = lines(0).Split("|")
                         For x = 1 To count
                             lines(x) = lines(x).Remove(0, 1)
@@ -333,6 +334,7 @@ Partial Public Class main
                         Next
                         f.Close()
                     End If
+                    End Using
                 Catch
                     MsgBox("Selected qna flash card file not accessible")
                 End Try
