@@ -8,7 +8,6 @@ Partial Public Class main
 
     Public Sub SelectWarmups()
         Dim openfile As New OpenFileDialog()
-        openfile.InitialDirectory = CD + DtClassesStr.Rows(SelectedClass)(9)
         ' The literal "CourseDirectory" becomes a per-course folder under \courses\, created when
         ' missing.
         If DtClassesStr.Rows(SelectedClass)(9) = "CourseDirectory" Then
@@ -18,6 +17,7 @@ Partial Public Class main
             DtClassesStr.Rows(SelectedClass)(9) = "\courses\" + DtClassesStr.Rows(SelectedClass)(1)
             DtClassesStr.Rows(SelectedClass)(10) = "\courses\" + DtClassesStr.Rows(SelectedClass)(1)
         End If
+        openfile.InitialDirectory = CD + DtClassesStr.Rows(SelectedClass)(9)
         If openfile.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim file As New IO.FileInfo(openfile.FileName)
             ' String.EndsWith is case-sensitive here regardless of Option Compare Text, so ".QNA"
@@ -86,9 +86,10 @@ Partial Public Class main
 
                     ' UBound - 1 skips the last element, which is the empty piece after the final
                     ' newline. Three CRLF-ended lines give 4 pieces and UPB 2. A last line without
-                    ' a trailing newline is dropped, and an empty file gives UPB -1 and loads
+                    ' a trailing newline is kept, and an empty file gives UPB -1 and loads
                     ' nothing.
                     UPB = UBound(sr) - 1
+                    If sr(UBound(sr)).Trim().Length > 0 Then UPB = UBound(sr)
                     Dim xx As String() = sr(0).Split("|")
                     For x = 0 To UPB
                         sr(x) = sr(x).Remove(0, 1)
@@ -108,6 +109,8 @@ Partial Public Class main
                     Fread.Close()
                 Catch
                     MsgBox("Selected xml warmup file not accessible")
+                Finally
+                    Fread.Close()
                 End Try
             Else
             End If
@@ -119,9 +122,11 @@ Partial Public Class main
                     ' DataSet.ReadXml merges into existing tables, so DtQnA is cleared first to
                     ' avoid stacking rows from earlier files.
                     DsQnA.ReadXml(WarmupPath)
-                    ' An empty result, a missing file or a failed read leaves warmups1 and
+                    ' A missing file or a failed read leaves warmups1 and
                     ' warmups2 holding the previous file's items.
                     If DtQnA.Rows.Count = 0 Then
+                        warmups1.Clear()
+                        warmups2.Clear()
                         MsgBox("Selected xml warmup file may be corrupt")
                     Else
                         For i = 0 To DtQnA.Rows.Count - 1
