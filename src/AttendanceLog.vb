@@ -199,7 +199,7 @@ Public Class AttendanceLog
 
     End Sub
 
-    Private Function CsvField(value As Object) As String
+    Friend Shared Function CsvField(value As Object) As String
         Dim s As String = If(IsDBNull(value), "", CStr(value))
         If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
             Return """" & s.Replace("""", """""") & """"

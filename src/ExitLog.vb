@@ -155,9 +155,9 @@ Public Class ExitLog
                 For i As Integer = 0 To main.DtExitLogs(main.SelectedClass).Rows.Count - 1
                     For j As Integer = 0 To main.DtExitLogs(main.SelectedClass).Columns.Count - 1
                         If j = main.DtExitLogs(main.SelectedClass).Columns.Count - 1 Then
-                            outstring += main.DtExitLogs(main.SelectedClass).Rows.Item(i).Item(j)
+                            outstring += AttendanceLog.CsvField(main.DtExitLogs(main.SelectedClass).Rows.Item(i).Item(j))
                         Else
-                            outstring += main.DtExitLogs(main.SelectedClass).Rows.Item(i).Item(j) + ","
+                            outstring += AttendanceLog.CsvField(main.DtExitLogs(main.SelectedClass).Rows.Item(i).Item(j)) + ","
                         End If
                     Next
                     objReader.WriteLine(outstring)
