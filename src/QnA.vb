@@ -226,9 +226,11 @@ Public Class QnA
                     ' character, the carriage return, splits the text. Every line after the first
                     ' therefore starts with a line feed, which the loop below strips. For "a|b" &
                     ' vbCrLf & "c|d" & vbCrLf the array is {"a|b", vbLf & "c|d", vbLf}. UBound is
-                    ' 2, so NumLines is 1 and the final piece is ignored.
+                    ' 2, so NumLines is 1 and the final piece is ignored. A last line without a
+                    ' final newline is kept.
                     Dim aryTextLines() = strWholeText.Split(Environment.NewLine)
                     Dim NumLines As Integer = UBound(aryTextLines) - 1
+                    If aryTextLines(UBound(aryTextLines)).Trim().Length > 0 Then NumLines = UBound(aryTextLines)
                     addedrows = NumLines
                     Dim Parts() As String = aryTextLines(0).Split("|")
                     ' add lines to dgv
