@@ -351,6 +351,9 @@ Partial Public Class main
                 Try
                     DsQnA.ReadXml(s)
                     If DtQnA.Rows.Count = 0 Then
+                        cards1.Clear()
+                        cards2.Clear()
+                        cards3.Clear()
                         MsgBox("Selected xml flash card may be corrupt or empty")
                     Else
                         For qa = 0 To DtQnA.Rows.Count - 1
