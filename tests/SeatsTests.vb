@@ -79,6 +79,11 @@ Public Class SeatsTests
             Assert.NotEqual(before(i), Place(others(i)))
             Assert.Equal(Place(others(i)), TestApp.Run(Function() TestApp.M.GbSeats(others(i)).Location))
         Next
+        ' with one student left free no arrangement can move everyone: it gives up and says so
+        OnSeat(others(0), Function(m) m.tmiAssigned)
+        OnSeat(others(1), Function(m) m.tmiAssigned)
+        TestApp.Run(Sub() TestApp.M.tmiRandomLayout.PerformClick())
+        Assert.True(Said("Too Many Seat Restrictions"))
     End Sub
 
     <Fact>
