@@ -327,6 +327,10 @@ Public Class ViewsTests
                         M().TmiStartOver.PerformClick()
                         Assert.Equal({"red", "blue", "red"}, Fronts(3).ToArray())
                         Assert.Equal("rojo", M().RtfFlash2.Text)
+                        ' a last line with no newline after it is a card too
+                        IO.File.WriteAllText(qna, "1|1||1|red|rojo|1|x" & vbCrLf & "1|1||1|blue|azul|2|x")
+                        M().TmiStartOver.PerformClick()
+                        Assert.Equal({"red", "blue", "red"}, Fronts(3).ToArray())
                     End Sub)
     End Sub
 
