@@ -290,4 +290,29 @@ Public Class PlansTests
         Assert.Equal({"Unit 1/Lesson 1", "Cells/Mitosis"}, Lessons())
     End Sub
 
+    <Fact>
+    Public Sub SetBuilderTakesTheLinkOffAnAnswerAndSavesARowTypedIntoTheGrid()
+        StartWithCourse()
+        Dim setFile = Path.Combine(OtherFolder(), "typed.xml")
+        TestApp.Answer(Sub(f)
+                           Dim sb = CType(f, GartaZo.SetBuilder)
+                           sb.rtbImport.Text = "Prophase" & vbTab & "first phase <http://cells.example>"
+                           sb.CbRemove.Checked = True
+                           sb.btnImport.PerformClick()
+                           ' typed into the grid: the cells left alone stay unset
+                           Dim typed = sb.dgvImport.Rows(sb.dgvImport.Rows.Add())
+                           typed.Cells(4).Value = "Telophase"
+                           typed.Cells(5).Value = "two nuclei form"
+                           sb.BtnSaveAs.PerformClick()
+                           sb.btnCancel.PerformClick()
+                       End Sub)
+        TestApp.Answer(PressOk)
+        TestApp.Answer(FileDialog(setFile))
+        TestApp.Run(Sub() TestApp.M.SetBuilderToolStripMenuItem1.PerformClick())
+        TestApp.Wait(300)
+        Dim ds As New GartaZo.DsQna
+        ds.ReadXml(setFile)
+        Assert.Equal({"Prophase=first phase ", "Telophase=two nuclei form"}, ds.Tables("DtQnA").Rows.Cast(Of DataRow)().Select(Function(r) r(4) & "=" & r(5)))
+    End Sub
+
 End Class
