@@ -328,7 +328,7 @@ Public Class SetBuilder
     Private Sub BtnClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClear.Click
         dgvImport.Rows.Clear()
     End Sub
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCourseFile.Click
+    Private Sub BtnCourseFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCourseFile.Click
         QnA.ShowDialog()
     End Sub
     Private Sub RePopulateCmbLesson()
