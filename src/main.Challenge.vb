@@ -138,9 +138,9 @@ Partial Public Class main
         SetTimerTimes()
 
         musicStarted = "no"
-        btnLeftPoints.Text = CInt(0)
+        btnLeftPoints.Text = 0
         leftPoints = 0
-        btnRightPoints.Text = CInt(0)
+        btnRightPoints.Text = 0
         rightPoints = 0
         ffmulti = "yes"
         Challenge = "yes"
