@@ -16,7 +16,6 @@ Public Class SetBuilder
     Dim StartPath As String                     ' A string used to store the location where the search for a set file starts
     Dim strfilename As String
     Public replace As String                    ' not sure of the purpose of this
-    Dim NullCells As Integer                    ' a count of the number of cells in a row that contain null values
     Dim NoQnA As Integer                        ' A count of the number of cells that contain null values in the question or answer column
     Private Sub SetBuilder_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' First, read the xml file that contains all the details of the Unit, Lesson, Custom names
@@ -835,14 +834,7 @@ Public Class SetBuilder
     End Sub
 
     Private Sub CheckNull(z As Object)
-        NullCells = 0
         NoQnA = 0
-        ' Counts Nothing cells in columns 0 to 6. The check column, the last one, is excluded.
-        For column As Integer = 0 To dgvImport.Columns.Count - 2
-            If dgvImport.Rows(z).Cells(column).Value Is Nothing Then
-                NullCells += 1
-            End If
-        Next
         ' In VB, Nothing = "" is True, so an unset question or answer counts here as empty as
         ' well.
         If dgvImport.Rows(z).Cells(4).Value = "" Then
