@@ -332,7 +332,6 @@ Partial Public Class main
                                 cards3.Add(tf(6))
                             End If
                         Next
-                        f.Close()
                     End If
                     End Using
                 Catch

@@ -106,7 +106,6 @@ Partial Public Class main
                         warmups1.Add(xx(4))
                         warmups2.Add(xx(5))
                     Next
-                    Fread.Close()
                 Catch
                     MsgBox("Selected xml warmup file not accessible")
                 Finally
