@@ -51,8 +51,6 @@ Partial Public Class main
                     LblLate(x).Visible = True
                 End If
             End If
-        Else
-            LblExit(x).Visible = False
         End If
         If DtClassesStr.Rows(SelectedClass)(35) = "yes" Then
             lblName(x).Visible = True
