@@ -160,6 +160,8 @@ Public Class EnterBirthdays
                             unslash = unslash.Replace("/", ".")
                             main.DtStudStr(main.SelectedClass).Rows(s).Item(4) = unslash
                         End If
+                        ' A date typed with the stored "." needs no replacing, but is written too.
+                        main.DtStudStr(main.SelectedClass).Rows(s).Item(4) = unslash
                         If dgvEnterBDays.Rows(sr).Cells(3).Value = True Then
                             main.DtStudStr(main.SelectedClass).Rows(s).Item(3) = "√"
                         Else

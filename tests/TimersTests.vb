@@ -135,11 +135,14 @@ Public Class TimersTests
         TestApp.StartMain()
         TestApp.Run(Sub()
                         M().DtStudStr(0).Rows(3)(1) = "Ana"
+                        M().DtStudStr(0).Rows(4)(1) = "Bo"
                         M().DtClassesInt.Rows(0)(11) = 1
                     End Sub)
         TestApp.Answer(Sub(f)
                            Dim dialog = CType(f, GartaZo.EnterBirthdays)
                            dialog.dgvEnterBDays.Rows(0).Cells(1).Value = Format(Now, "MM/dd")
+                           ' typed with the stored separator
+                           dialog.dgvEnterBDays.Rows(1).Cells(1).Value = "12.25"
                            dialog.BtnOk.PerformClick()
                        End Sub)
         TestApp.Run(Sub() M().tmiEnterBdays.PerformClick())
@@ -147,6 +150,7 @@ Public Class TimersTests
                         Dim items = M().lbBdays.Items.Cast(Of String)().ToList()
                         Assert.Contains(Now.Month & "/" & Format(Now.Day, "00") & " Ana", items)
                         Assert.Equal("1", M().DtStudInt(0).Rows(3)(8))
+                        Assert.Equal("12.25", M().DtStudStr(0).Rows(4)(4))
                     End Sub)
     End Sub
 
