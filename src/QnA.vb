@@ -55,7 +55,7 @@ Public Class QnA
                 End If
 
             Catch ex As Exception
-
+                MsgBox("Course Qna file not accessible" + Environment.NewLine + "Course file will be blank")
             End Try
 
         End If
@@ -280,7 +280,7 @@ Public Class QnA
                     Fillboxes()
                 End If
             Catch ex As Exception
-
+                MsgBox("Selected set file not accessible")
             End Try
 
         End If

@@ -221,6 +221,10 @@ Public Class PlansTests
         TestApp.Answer(FileDialog(fromCourse))
         TestApp.Run(Sub() TestApp.M.tmiQnA.PerformClick())
         Assert.Equal({"Prophase", "Metaphase", "Anaphase"}, Questions(fromCourse))
+        ' a course file that cannot be read is told, not shown as an empty set
+        File.WriteAllText(Path.Combine(folder, "courses", "Biology", "Biology.xml"), "not xml")
+        TestApp.Run(Sub() TestApp.M.tmiQnA.PerformClick())
+        Assert.True(Said("Course Qna file not accessible"))
     End Sub
 
     <Fact>
